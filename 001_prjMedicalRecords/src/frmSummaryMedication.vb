@@ -1,0 +1,107 @@
+Public Class frmSummaryMedication
+
+#Region " Variables & Methods "
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+
+        ' In the designer, attach the visibility binding objects to a function
+        ' which will set the Visible property to true whenever the data in the bound
+        ' object isn't null (DbNull.Value).  This is required to display any controls
+        ' hooked up to binding objects coming from outer joins.
+        Me.AttachVisibilityBindings(Me.Controls)
+    End Sub
+
+    ''' <summary>
+    ''' Only controls directly in the given collection are checked; labels placed inside a container
+    ''' would keep a plain Visible binding.
+    ''' </summary>
+    Sub AttachVisibilityBindings( _
+        ByVal controls As Control.ControlCollection)
+        Dim ctrl As Integer
+
+        For ctrl = 0 To controls.Count - 1
+            If Not controls(ctrl).DataBindings("Visible") Is Nothing Then
+                AddHandler controls(ctrl).DataBindings( _
+                    "Visible").Format, _
+                    AddressOf Me.Visibility_Format
+                ' Never keeps the computed True or False from being written back into the bound
+                ' column.
+                controls(ctrl).DataBindings( _
+                    "Visible").DataSourceUpdateMode = _
+                        System.Windows.Forms.DataSourceUpdateMode.Never
+            End If
+        Next ctrl
+    End Sub 'AttachVisibilityBindings
+
+    Sub Visibility_Format(ByVal sender As Object, _
+        ByVal e As System.Windows.Forms.ConvertEventArgs)
+        ' Any value other than DBNull, including an empty string, shows the control.
+        If e.Value Is DBNull.Value Then
+            e.Value = False
+        Else
+            e.Value = True
+        End If
+    End Sub 'Visibility_Format
+
+    ' Declare a var to save the current instance of the form
+    Private Shared defaultInstance As frmSummaryMedication
+
+    ' This method is used to get the current instance of the form
+    Public Shared Function Instance(ByVal bindingSource As BindingSource) As frmSummaryMedication
+        'Set the cursor to a ho er glass
+        System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
+
+        ' The data source is taken only on the first call; later calls reuse it and copy just the
+        ' new position.
+        If defaultInstance Is Nothing Then
+            defaultInstance = New frmSummaryMedication()
+            defaultInstance.TblMedicationBindingSource.DataSource = _
+                bindingSource
+        End If
+
+        ' Reset to scroll position
+        defaultInstance.AutoScrollPosition = New Point(0, 0)
+        ' Query the data
+        defaultInstance.TblMedicationBindingSource.Position = _
+             bindingSource.Position
+        'Retrieve data successfully so set the cursor back to default
+        System.Windows.Forms.Cursor.Current = Cursors.Default
+
+        Return defaultInstance
+    End Function
+
+#End Region
+
+#Region " Event Procedures "
+
+    Private Sub mnuClose_Click(ByVal sender As System.Object, _
+        ByVal e As System.EventArgs) Handles mnuClose.Click
+
+        'Close the form
+        Me.Close()
+
+    End Sub
+
+    ''' <summary>
+    ''' The summary closes only after the modal edit dialog returns, whatever its result.
+    ''' </summary>
+    Private Sub mnuEdit_Click(ByVal sender As System.Object, _
+        ByVal e As System.EventArgs) Handles mnuEdit.Click
+        Dim objEditMedication As frmEditMedication
+
+        'Get the Edit Medication Dialog
+        objEditMedication = frmEditMedication.Instance(TblMedicationBindingSource)
+
+        'Show the edit dialog
+        objEditMedication.ShowDialog()
+
+        'Close the Summary Medication Dialog
+        Me.Close()
+
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,92 @@
+Imports System.Data.SqlServerCe
+
+Module mdlGlobals
+
+    Public strStartUp As String
+    Public sqlResult As Integer
+    Public AddAppointment As Boolean
+    Public AddMedication As Boolean
+    Public UpdateOrder As Boolean
+    Public PatientKnown As Boolean
+
+    Public yPos As Integer
+    Public UseableScreen As Integer
+    Public WorkingArea As Integer
+    Public ScreenWidth As Integer
+    Public TabHeight As Integer
+
+    Public dgDataGrid As DataGrid
+    Public dgTableStyle As DataGridTableStyle
+    Public dgTable As String
+
+    Public pbxIcon As PictureBox
+    Public icnSpacing As Integer
+    Public icnSize As Integer
+
+    Public PanelHeight As Integer
+    Public DataGridHeight As Integer
+
+    Public cntPatient As Integer
+    Public cntPharmacy As Integer
+    Public cntMedication As Integer
+    Public cntDoctor As Integer
+    Public cntSurgery As Integer
+    Public cntAppointment As Integer
+    Public cntPatientMedication As Integer
+
+    Public dtPatientDoctorSummary As New DataTable
+    Public dtReOrderSummary As New DataTable
+
+    Public colDataGrid As New Collection
+    Public colDataGridStyle As New Collection
+    Public colTables As New Collection
+    Public colIcons As New Collection
+
+    Public strPatient, strPharmacy, strMedication, strSurgery, strDoctor As String
+
+    ' Display errors returned from SQL Server CE.
+    Function ShowErrors(ByVal e As SqlCeException) As Object
+        Dim err As SqlCeError
+        Dim errorlist As SqlCeErrorCollection = e.Errors
+        Dim builder As New Text.StringBuilder
+
+        ' The Message property of the SqlCeException contains a generic 
+        ' message along with the first SqlCeError object's message.
+
+        Dim ie As Exception = e.InnerException
+        If Not ie Is Nothing Then
+            ' The inner exception gets its own box before any error details.
+            MessageBox.Show("Inner Exception: " & ie.ToString)
+        End If
+
+        Dim iserr As Integer
+        Dim errPar As String
+
+        For Each err In errorlist
+            ' Prints the HResult in hex, e.g. -2147467259 shows as 80004005.
+            builder.Append(ControlChars.Cr & " Error Code: " & err.HResult.ToString("X"))
+            builder.Append(ControlChars.Cr & " Message   : " & err.Message)
+            builder.Append(ControlChars.Cr & " Minor Err.: " & err.NativeError)
+            builder.Append(ControlChars.Cr & " Source    : " & err.Source)
+
+            For Each iserr In err.NumericErrorParameters
+                ' Zero-valued numeric parameters are left out.
+                If 0 <> iserr Then builder.Append(ControlChars.Cr & " Num. Par. : " & iserr)
+            Next
+
+            For Each errPar In err.ErrorParameters
+                ' Empty parameters are skipped; a Nothing string also equals String.Empty in
+                ' Visual Basic, so null parameters are skipped too.
+                If errPar <> String.Empty Then builder.Append(ControlChars.Cr & " Err. Par. : " & errPar)
+            Next
+
+            ' One box is shown per SqlCeError, so an exception carrying three errors shows three
+            ' boxes in turn.
+            MessageBox.Show(builder.ToString())
+            ' Clears the text so each box shows only the current error; without this, later boxes
+            ' would repeat earlier errors.
+            builder.Remove(0, builder.Length)
+        Next
+    End Function
+
+End Module
