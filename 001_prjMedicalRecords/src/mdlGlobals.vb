@@ -44,6 +44,41 @@ Module mdlGlobals
 
     Public strPatient, strPharmacy, strMedication, strSurgery, strDoctor As String
 
+    ' The start: the device screen the forms were drawn for, the splash, the database, the main window.
+    Public Sub Main()
+        strStartUp = IO.Path.GetDirectoryName(New Uri(Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase).LocalPath)
+        ScreenWidth = 240
+        UseableScreen = 268
+        icnSize = ScreenWidth / 5
+        frmSplash.Show()
+        Application.DoEvents()
+        Try
+            CreateDatabase()
+        Catch ex As SqlCeException
+            ShowErrors(ex)
+        End Try
+        Application.Run(New frmMain)
+    End Sub
+
+    ' Creates MedicalRecords.sdf from the shipped schema when the file is missing.
+    Public Sub CreateDatabase()
+        Dim strDatabase As String = strStartUp & "\MedicalRecords.sdf"
+        If IO.File.Exists(strDatabase.Replace("\", IO.Path.DirectorySeparatorChar)) Then Exit Sub
+        Dim strConnection As String = "Persist Security Info=False; Data Source=" & strDatabase
+        Dim engine As New SqlCeEngine(strConnection)
+        engine.CreateDatabase()
+        Dim cn As New SqlCeConnection(strConnection)
+        cn.Open()
+        Try
+            For Each strSQL As String In IO.File.ReadAllText(IO.Path.Combine(strStartUp, "MedicalRecords.sql")).Split(";"c)
+                Dim command As New SqlCeCommand(strSQL, cn)
+                command.ExecuteNonQuery()
+            Next
+        Finally
+            cn.Close()
+        End Try
+    End Sub
+
     ' Display errors returned from SQL Server CE.
     Function ShowErrors(ByVal e As SqlCeException) As Object
         Dim err As SqlCeError
