@@ -207,13 +207,14 @@ Namespace System.Data.SqlServerCe
         End Function
 
         ' SQL Server Compact nests joins as "A JOIN B JOIN C ON c1 ON c2", which SQLite does not
-        ' parse. An ON that follows another ON's condition, with no JOIN between, becomes AND:
-        ' the same rows for inner joins.
+        ' parse. An ON that follows another ON's condition, with no JOIN and no closing bracket of
+        ' a nested join between, becomes AND: the same rows for inner joins.
         Friend Shared Function EngineText(ByVal sql As String) As String
             Dim pieces() As String = Regex.Split(sql, "\bON\b", RegexOptions.IgnoreCase)
             Dim text As New Text.StringBuilder(pieces(0))
             For i As Integer = 1 To pieces.Length - 1
-                If i > 1 AndAlso Not Regex.IsMatch(pieces(i - 1), "\bJOIN\b", RegexOptions.IgnoreCase) Then
+                If i > 1 AndAlso Not Regex.IsMatch(pieces(i - 1), "\bJOIN\b", RegexOptions.IgnoreCase) AndAlso _
+                        pieces(i - 1).Split(")"c).Length <= pieces(i - 1).Split("("c).Length Then
                     text.Append("AND")
                 Else
                     text.Append("ON")

@@ -150,7 +150,6 @@ Partial Class frmEditPatient
         'dtpPatientDoB
         '
         Me.dtpPatientDoB.CustomFormat = "dd MMM yy"
-        Me.dtpPatientDoB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblPatientBindingSource, "PatientDoB", True))
         Me.dtpPatientDoB.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TblPatientBindingSource, "PatientDoB", True))
         Me.dtpPatientDoB.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular)
         Me.dtpPatientDoB.Format = System.Windows.Forms.DateTimePickerFormat.Custom

@@ -277,7 +277,6 @@ Partial Class frmSummaryPatient
         'dtpPatientDoB
         '
         Me.dtpPatientDoB.CustomFormat = "dd MMM yy"
-        Me.dtpPatientDoB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblPatientBindingSource, "PatientDoB", True))
         Me.dtpPatientDoB.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TblPatientBindingSource, "PatientDoB", True))
         Me.dtpPatientDoB.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpPatientDoB.Location = New System.Drawing.Point(94, 173)
