@@ -4,7 +4,6 @@ Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call LoadRecords()
-        frmSplash.Close()
     End Sub
 
     Public Sub LoadRecords()

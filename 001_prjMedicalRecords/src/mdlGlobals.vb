@@ -44,36 +44,37 @@ Module mdlGlobals
 
     Public strPatient, strPharmacy, strMedication, strSurgery, strDoctor As String
 
-    ' The start: the device screen the forms were drawn for, the splash, the database, the main window.
+    ' The start: the splash, then the main window.
     Public Sub Main()
+        Dim splash As New frmSplash
+        splash.Show()
+        Application.DoEvents()
+        Call StartUp()
+        splash.Close()
+        Application.Run(New frmMain)
+    End Sub
+
+    ' Sets the device screen the forms were drawn for and the program's folder, and creates
+    ' MedicalRecords.sdf there from the shipped schema when the file is missing.
+    Public Sub StartUp()
         strStartUp = IO.Path.GetDirectoryName(New Uri(Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase).LocalPath)
         ScreenWidth = 240
         UseableScreen = 268
         icnSize = ScreenWidth / 5
-        frmSplash.Show()
-        Application.DoEvents()
-        Try
-            CreateDatabase()
-        Catch ex As SqlCeException
-            ShowErrors(ex)
-        End Try
-        Application.Run(New frmMain)
-    End Sub
+        If IO.File.Exists(IO.Path.Combine(strStartUp, "MedicalRecords.sdf")) Then Exit Sub
 
-    ' Creates MedicalRecords.sdf from the shipped schema when the file is missing.
-    Public Sub CreateDatabase()
-        Dim strDatabase As String = strStartUp & "\MedicalRecords.sdf"
-        If IO.File.Exists(strDatabase.Replace("\", IO.Path.DirectorySeparatorChar)) Then Exit Sub
-        Dim strConnection As String = "Persist Security Info=False; Data Source=" & strDatabase
-        Dim engine As New SqlCeEngine(strConnection)
-        engine.CreateDatabase()
+        Dim strConnection As String = "Persist Security Info=False; Data Source=" & strStartUp & "\MedicalRecords.sdf"
         Dim cn As New SqlCeConnection(strConnection)
-        cn.Open()
         Try
+            Dim engine As New SqlCeEngine(strConnection)
+            engine.CreateDatabase()
+            cn.Open()
             For Each strSQL As String In IO.File.ReadAllText(IO.Path.Combine(strStartUp, "MedicalRecords.sql")).Split(";"c)
                 Dim command As New SqlCeCommand(strSQL, cn)
                 command.ExecuteNonQuery()
             Next
+        Catch ex As SqlCeException
+            ShowErrors(ex)
         Finally
             cn.Close()
         End Try

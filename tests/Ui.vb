@@ -1,0 +1,100 @@
+Imports System.Data.SqlServerCe
+Imports System.Threading
+
+' Runs the program's forms on one thread with a message loop, answers the dialogs they open, and
+' reads and writes MedicalRecords.sdf for the tests.
+Public Module Ui
+
+    Private host As Form
+    Private main As frmMain
+    Private failure As Exception
+
+    ' Runs the action on the forms' thread; what fails there fails the test.
+    Public Sub Run(ByVal action As Action)
+        If host Is Nothing Then
+            Dim ready As New ManualResetEvent(False)
+            Dim thread As New Thread(Sub()
+                                         AddHandler Application.ThreadException, Sub(s, e) failure = e.Exception
+                                         host = New Form()
+                                         host.CreateControl()
+                                         ready.Set()
+                                         Application.Run()
+                                     End Sub)
+            thread.SetApartmentState(ApartmentState.STA)
+            thread.IsBackground = True
+            thread.Start()
+            ready.WaitOne()
+        End If
+        failure = Nothing
+        host.Invoke(New MethodInvoker(Sub()
+                                          Try
+                                              action()
+                                          Catch ex As Exception
+                                              failure = ex
+                                          End Try
+                                      End Sub))
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
+    End Sub
+
+    ' Answers the next form of type T to show, inside its modal loop.
+    Public Sub WhenShown(Of T As Form)(ByVal answer As Action(Of T))
+        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                   If frm Is Nothing Then Exit Sub
+                                   timer.Dispose()
+                                   Try
+                                       answer(frm)
+                                   Catch ex As Exception
+                                       failure = ex
+                                       frm.Close()
+                                   End Try
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ' Answers the next message box: its text goes to the list, and the box is closed.
+    Public Sub WhenMessage(ByVal messages As List(Of String))
+        WhenShown(Of Form)(Sub(frm)
+                               If frm.GetType().Name <> "MessageBoxForm" Then
+                                   WhenMessage(messages)
+                                   Exit Sub
+                               End If
+                               messages.Add(frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm))
+                               frm.Close()
+                           End Sub)
+    End Sub
+
+    ' The main window over a new, empty MedicalRecords.sdf, as the start makes it. One window
+    ' serves every test, as the summary forms keep the first list they are given.
+    Public Function MainWindow() As frmMain
+        IO.File.Delete(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MedicalRecords.sdf"))
+        StartUp()
+        If main Is Nothing Then
+            main = New frmMain()
+            main.Show()
+        End If
+        main.LoadRecords()
+        Return main
+    End Function
+
+    Public Function Query(ByVal sql As String) As DataTable
+        Dim table As New DataTable
+        Dim adapter As New SqlCeDataAdapter()
+        adapter.SelectCommand = New SqlCeCommand(sql, New SqlCeConnection("Data Source=" & strStartUp & "\MedicalRecords.sdf"))
+        adapter.Fill(table)
+        Return table
+    End Function
+
+    Public Sub Execute(ByVal sql As String)
+        Dim cn As New SqlCeConnection("Data Source=" & strStartUp & "\MedicalRecords.sdf")
+        cn.Open()
+        Try
+            Dim command As New SqlCeCommand(sql, cn)
+            command.ExecuteNonQuery()
+        Finally
+            cn.Close()
+        End Try
+    End Sub
+
+End Module
