@@ -16,7 +16,7 @@ Public Module Ui
             Dim thread As New Thread(Sub()
                                          AddHandler Application.ThreadException, Sub(s, e) failure = e.Exception
                                          host = New Form()
-                                         host.CreateControl()
+                                         Dim handle As IntPtr = host.Handle
                                          ready.Set()
                                          Application.Run()
                                      End Sub)
@@ -40,7 +40,7 @@ Public Module Ui
     Public Sub WhenShown(Of T As Form)(ByVal answer As Action(Of T))
         Dim timer As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                   Dim frm As T = Application.OpenForms.OfType(Of T)().LastOrDefault(Function(f) f.Visible)
                                    If frm Is Nothing Then Exit Sub
                                    timer.Dispose()
                                    Try
@@ -51,6 +51,15 @@ Public Module Ui
                                    End Try
                                End Sub
         timer.Start()
+    End Sub
+
+    ' Clicks a menu item of the form by its text, as ("Patient", "Edit Details").
+    Public Sub Choose(ByVal frm As Form, ByVal ParamArray path() As String)
+        Dim item As Menu = frm.Menu
+        For Each text As String In path
+            item = item.MenuItems.Cast(Of MenuItem)().First(Function(m) m.Text = text)
+        Next
+        CType(item, MenuItem).PerformClick()
     End Sub
 
     ' Answers the next message box: its text goes to the list, and the box is closed.
