@@ -62,6 +62,22 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub SecondAddAddsAnotherRow()
+        Run(Sub()
+                Dim main As frmMain = MainWindow()
+                main.tabMain.SelectedIndex = 1
+                For Each name As String In {"Dr Who", "Dr No"}
+                    WhenShown(Of frmAddDoctor)(Sub(frm)
+                                                   frm.txtDoctorName.Text = name
+                                                   Choose(frm, "Close")
+                                               End Sub)
+                    Choose(main, "Add")
+                Next
+            End Sub)
+        Assert.Equal(2, Query("SELECT * FROM tblDoctor").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub CancelledAddSavesNothing()
         Run(Sub()
                 Dim main As frmMain = MainWindow()

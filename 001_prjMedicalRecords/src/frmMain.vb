@@ -60,7 +60,7 @@ Public Class frmMain
     Private Sub mnuAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAdd.Click
         Dim bsource As BindingSource = CType(tabMain.SelectedTab.Controls(0), ListBox).DataSource
         Dim frmAdd As Form = Nothing
-        bsource.AddNew()
+        bsource.Position = bsource.IndexOf(bsource.AddNew())
         Select Case tabMain.SelectedIndex
             Case 0
                 frmAdd = New frmAddPatient(bsource)
