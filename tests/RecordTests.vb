@@ -78,6 +78,25 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub FocusingAFieldRaisesTheKeyboardAndScrollsToIt()
+        Dim heights As New List(Of Integer)
+        Run(Sub()
+                Dim main As frmMain = MainWindow()
+                main.tabMain.SelectedIndex = 0
+                WhenShown(Of frmAddPatient)(Sub(frm)
+                                                frm.txtPatientMobileNo.Focus()
+                                                heights.Add(If(frm.InputPanel1.Enabled, frm.Panel1.Height, 0))
+                                                heights.Add(frm.txtPatientMobileNo.Bottom)
+                                                Choose(frm, "Cancel")
+                                            End Sub)
+                Choose(main, "Add")
+            End Sub)
+        ' The field sits at 193 to 219, under the keyboard until the panel scrolls.
+        Assert.Equal(188, heights(0))
+        Assert.InRange(heights(1), 0, 188)
+    End Sub
+
+    <Fact>
     Public Sub CancelledAddSavesNothing()
         Run(Sub()
                 Dim main As frmMain = MainWindow()

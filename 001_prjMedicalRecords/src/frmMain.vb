@@ -40,7 +40,10 @@ Public Class frmMain
     ''' </summary>
     Private Sub mnuView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuView.Click, _
             lstPatient.Click, lstDoctor.Click, lstSurgery.Click, lstPharmacy.Click, lstMedication.Click
-        Dim bsource As BindingSource = CType(tabMain.SelectedTab.Controls(0), ListBox).DataSource
+        Dim lstRecords As ListBox = tabMain.SelectedTab.Controls(0)
+        Dim bsource As BindingSource = lstRecords.DataSource
+        ' The chosen row is the one the summary shows.
+        If lstRecords.SelectedIndex >= 0 Then bsource.Position = lstRecords.SelectedIndex
         If bsource.Current Is Nothing Then Exit Sub
         Select Case tabMain.SelectedIndex
             Case 0
