@@ -62,6 +62,40 @@ Public Module Ui
         CType(item, MenuItem).PerformClick()
     End Sub
 
+    ' A tap on a control whose Click the program handles, as on a grid.
+    Public Sub Tap(ByVal target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ' The main window over two patients, two doctors, two surgeries, a pharmacy and three
+    ' medications.
+    Public Function MainWindowWithRecords() As frmMain
+        Dim main As frmMain = MainWindow()
+        Execute("INSERT INTO tblPatient (PatientFirstName, PatientSurname, PatientDoB) VALUES ('Ann', 'Lee', '19800101')")
+        Execute("INSERT INTO tblPatient (PatientFirstName, PatientSurname, PatientDoB) VALUES ('Bob', 'Ray', '19900202')")
+        Execute("INSERT INTO tblDoctor (DoctorName) VALUES ('Dr Who')")
+        Execute("INSERT INTO tblDoctor (DoctorName) VALUES ('Dr No')")
+        Execute("INSERT INTO tblSurgery (SurgeryName) VALUES ('Elm Street')")
+        Execute("INSERT INTO tblSurgery (SurgeryName) VALUES ('Oak Lane')")
+        Execute("INSERT INTO tblPharmacy (PharmacyName) VALUES ('Boots')")
+        Execute("INSERT INTO tblMedication (MedicationTitle, MedicationStrength) VALUES ('Aspirin', '75mg')")
+        Execute("INSERT INTO tblMedication (MedicationTitle, MedicationStrength) VALUES ('Statin', '10mg')")
+        Execute("INSERT INTO tblMedication (MedicationTitle, MedicationStrength) VALUES ('Insulin', '5ml')")
+        main.LoadRecords()
+        main.tabMain.SelectedIndex = 0
+        Return main
+    End Function
+
+    ' Opens the summary of the patient in the given row of the main window's list.
+    Public Sub OpenPatient(ByVal main As frmMain, ByVal row As Integer, ByVal answer As Action(Of frmSummaryPatient))
+        main.lstPatient.SelectedIndex = row
+        WhenShown(Of frmSummaryPatient)(Sub(frm)
+                                            answer(frm)
+                                            Choose(frm, "Close")
+                                        End Sub)
+        Choose(main, "View")
+    End Sub
+
     ' Answers the next message box: its text goes to the list, and the box is closed.
     Public Sub WhenMessage(ByVal messages As List(Of String))
         WhenShown(Of Form)(Sub(frm)

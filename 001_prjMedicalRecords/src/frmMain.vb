@@ -82,6 +82,16 @@ Public Class frmMain
         Else
             bsource.CancelEdit()
         End If
+        ' Unbinds the form from the list, which goes on moving after it closes.
+        Call Unbind(frmAdd)
+        frmAdd.Dispose()
+    End Sub
+
+    Private Sub Unbind(ByVal parent As Control)
+        For Each ctl As Control In parent.Controls
+            ctl.DataBindings.Clear()
+            Call Unbind(ctl)
+        Next
     End Sub
 
 End Class

@@ -70,7 +70,7 @@ Public Class frmPatientDoctorSummary
         ' The grid applies this style only when its MappingName matches the bound table's name, so
         ' it must stay in step with dtPatientDoctorSummary's TableName.
         SDRTableStyle.MappingName = ""
-        dgPatientDoctorSummary.TableStyles.Add(SDRTableStyle)
+        If dgPatientDoctorSummary.TableStyles.Count = 0 Then dgPatientDoctorSummary.TableStyles.Add(SDRTableStyle)
 
         'The doctor patient record id
         SDRColumnStyle = New DataGridTextBoxColumn

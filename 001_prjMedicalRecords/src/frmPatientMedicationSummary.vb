@@ -54,7 +54,7 @@ Public Class frmPatientMedicationSummary
         ' The style only takes effect while MappingName matches the bound table's TableName, and
         ' this table is never given a name.
         cs.MappingName = ""
-        dgPatientMedicationSummary.TableStyles.Add(cs)
+        If dgPatientMedicationSummary.TableStyles.Count = 0 Then dgPatientMedicationSummary.TableStyles.Add(cs)
         col = New DataGridTextBoxColumn()
         col.MappingName = "PatientMedicationID"
         col.HeaderText = "ID"

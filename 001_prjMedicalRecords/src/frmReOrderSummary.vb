@@ -53,7 +53,7 @@ Public Class frmReOrderSummary
         dgReOrderSummary.Top = 30
         dgReOrderSummary.Left = 0
         ts.MappingName = ""
-        dgReOrderSummary.TableStyles.Add(ts)
+        If dgReOrderSummary.TableStyles.Count = 0 Then dgReOrderSummary.TableStyles.Add(ts)
 
         'create text column style and assign its column name (from database field)
         cs = New DataGridTextBoxColumn

@@ -74,13 +74,12 @@ Public Class frmSummaryPatient
             dtpPatientDoB.Visible = True
         End If
 
-        Call LoadPatientDoctor()
-        Call LoadPatientMedication()
-
-
         ' cntPatient is the @PatientID used by both grid queries. Val gives 0 for an empty or
         ' non-numeric label.
         cntPatient = Val(PatientIDLabel1.Text)
+
+        Call LoadPatientDoctor()
+        Call LoadPatientMedication()
 
         strPatient = PatientFirstNameLabel1.Text & " " & PatientSurnameLabel1.Text
     End Sub
@@ -129,7 +128,7 @@ Public Class frmSummaryPatient
         ' apply to it.
         tsPatientDoctor.MappingName = ""
 
-        dgPatientMedication.TableStyles.Add(tsPatientDoctor)
+        If dgPatientMedication.TableStyles.Count = 0 Then dgPatientMedication.TableStyles.Add(tsPatientDoctor)
 
         tbcPatientDoctor.MappingName = "MedicationTitle"
         tbcPatientDoctor.HeaderText = "Medication Name"
@@ -201,7 +200,7 @@ Public Class frmSummaryPatient
 
         tsPatientDoctor.MappingName = ""
 
-        dgPatientDoctor.TableStyles.Add(tsPatientDoctor)
+        If dgPatientDoctor.TableStyles.Count = 0 Then dgPatientDoctor.TableStyles.Add(tsPatientDoctor)
 
         tbcPatientDoctor = New DataGridTextBoxColumn
         tbcPatientDoctor.MappingName = "DoctorName"
