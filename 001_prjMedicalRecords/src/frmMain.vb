@@ -61,7 +61,9 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAdd.Click
-        Dim bsource As BindingSource = CType(tabMain.SelectedTab.Controls(0), ListBox).DataSource
+        ' A list of its own for the Add form: bindings that stay on a closed form would follow the
+        ' list on screen.
+        Dim bsource As New BindingSource(DsMedicalRecords, CType(tabMain.SelectedTab.Controls(0), ListBox).DataSource.DataMember)
         Dim frmAdd As Form = Nothing
         bsource.Position = bsource.IndexOf(bsource.AddNew())
         Select Case tabMain.SelectedIndex
@@ -82,16 +84,7 @@ Public Class frmMain
         Else
             bsource.CancelEdit()
         End If
-        ' Unbinds the form from the list, which goes on moving after it closes.
-        Call Unbind(frmAdd)
         frmAdd.Dispose()
-    End Sub
-
-    Private Sub Unbind(ByVal parent As Control)
-        For Each ctl As Control In parent.Controls
-            ctl.DataBindings.Clear()
-            Call Unbind(ctl)
-        Next
     End Sub
 
 End Class
