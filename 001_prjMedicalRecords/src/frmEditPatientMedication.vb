@@ -93,7 +93,7 @@ Public Class frmEditPatientMedication
         cmbMedication.SelectedValue = dtPatientMedication.Rows(0).Item(1)
         cmbPatient.SelectedValue = dtPatientMedication.Rows(0).Item(2)
         dtpStartDate.Value = dtPatientMedication.Rows(0).Item(3)
-        chkActive.CheckState = dtPatientMedication.Rows(0).Item(4)
+        chkActive.Checked = dtPatientMedication.Rows(0).Item(4)
         txtDailyQuantity.Text = dtPatientMedication.Rows(0).Item(5)
         txtInitialValue.Text = dtPatientMedication.Rows(0).Item(6)
 

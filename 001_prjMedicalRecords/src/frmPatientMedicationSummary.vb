@@ -118,7 +118,7 @@ Public Class frmPatientMedicationSummary
     End Sub
 
     Private Sub mnuAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAdd.Click
-        AddAppointment = True
+        AddMedication = True
         frmAddPatientMedication.ShowDialog()
         Me.Close()
     End Sub
