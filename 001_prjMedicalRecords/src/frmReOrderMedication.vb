@@ -209,7 +209,7 @@ Public Class frmReOrderMedication
     ''' This shrinks the panel by the input panel's height while the input panel is shown. For
     ''' example, with UseableScreen at 268 and an input panel 80 high, the panel becomes 188.
     ''' </summary>
-    Private Sub sipChange(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub sipChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles InputPanel1.EnabledChanged
         PanelHeight = InputPanel1.Bounds.Height
         If InputPanel1.Enabled Then
             Panel1.Height = UseableScreen - PanelHeight

@@ -153,6 +153,7 @@ Public Class frmReOrderSummary
         ' Blocks until the editor closes; the ID and flag are set first so they are in place when
         ' it opens.
         frmReOrderMedication.ShowDialog()
+        UpdateOrder = False
 
         LoadReOrderSummary()
 
