@@ -432,7 +432,8 @@ Namespace System.Data.SqlServerCe
         Private ReadOnly _errorParameters() As String = {"", "", ""}
 
         Friend Sub New(ByVal engineError As SqliteException)
-            _message = engineError.Message
+            ' Mono.Data.Sqlite puts "SQLite error" and a line break before the engine's own message.
+            _message = engineError.Message.Substring(engineError.Message.IndexOf(ControlChars.Lf) + 1).Trim()
             _nativeError = CInt(engineError.ErrorCode)
             ' SQLite names the object at fault after the last colon, as in "no such table: tblX".
             Dim colon As Integer = _message.LastIndexOf(": ")
