@@ -50,6 +50,8 @@ Module mdlGlobals
         splash.Show()
         Application.DoEvents()
         Call StartUp()
+        ' Leaves the splash up for a second, as the start takes no time here.
+        Threading.Thread.Sleep(1000)
         splash.Close()
         Application.Run(New frmMain)
     End Sub
