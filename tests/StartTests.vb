@@ -17,9 +17,7 @@ Public Class StartTests
                                      End Try
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
-        Using ExecutionContext.SuppressFlow()
-            thread.Start()
-        End Using
+        thread.Start()
         thread.Join()
         If failure IsNot Nothing Then Throw failure
     End Sub
