@@ -96,19 +96,22 @@ Public Class RecordTests
         Assert.InRange(heights(1), 0, 188)
     End Sub
 
+    ' Cancel with a patient listed: the closed form's date picker must not take that patient's date.
     <Fact>
     Public Sub CancelledAddSavesNothing()
         Run(Sub()
                 Dim main As frmMain = MainWindow()
-                main.tabMain.SelectedIndex = 1
-                WhenShown(Of frmAddDoctor)(Sub(frm)
-                                               frm.txtDoctorName.Text = "Dr Who"
-                                               Choose(frm, "Cancel")
-                                           End Sub)
+                Execute("INSERT INTO tblPatient (PatientFirstName, PatientSurname, PatientDoB) VALUES ('Ann', 'Lee', '19800101')")
+                main.LoadRecords()
+                main.tabMain.SelectedIndex = 0
+                WhenShown(Of frmAddPatient)(Sub(frm)
+                                                frm.txtPatientFirstName.Text = "Bob"
+                                                Choose(frm, "Cancel")
+                                            End Sub)
                 Choose(main, "Add")
-                Assert.Equal(0, main.lstDoctor.Items.Count)
+                Assert.Equal(1, main.lstPatient.Items.Count)
             End Sub)
-        Assert.Equal(0, Query("SELECT * FROM tblDoctor").Rows.Count)
+        Assert.Equal(1, Query("SELECT * FROM tblPatient").Rows.Count)
     End Sub
 
     <Fact>

@@ -82,6 +82,8 @@ Public Class frmMain
             bsource.EndEdit()
             Call SaveRecords()
         Else
+            ' The closed form's bindings would take the listed row Mono makes current again.
+            bsource.SuspendBinding()
             bsource.CancelEdit()
         End If
         frmAdd.Dispose()
