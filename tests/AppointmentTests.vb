@@ -39,31 +39,40 @@ Public Class AppointmentTests
         Assert.Equal({2, 1}, counts)
     End Sub
 
+    ' Taps the first appointment of the patient in the given row: what its edit form loads goes to
+    ' shown, and Close saves the new time.
+    Private Shared Sub EditAppointment(ByVal main As frmMain, ByVal row As Integer, ByVal time As Date, _
+            ByVal shown As List(Of Object), ByVal messages As List(Of String))
+        OpenPatient(main, row, Sub(summary)
+                                   WhenShown(Of frmPatientDoctorSummary)(Sub(list)
+                                                                             WhenShown(Of frmEditAppointment)(Sub(frm)
+                                                                                                                  shown.AddRange({frm.cmbPatient.SelectedValue, frm.cmbDoctor.SelectedValue, frm.dtpAppointmentDate.Value.Date, frm.dtpAppointmentTime.Value.ToString("HH:mm")})
+                                                                                                                  frm.dtpAppointmentTime.Value = time
+                                                                                                                  WhenMessage(messages)
+                                                                                                                  Choose(frm, "Close")
+                                                                                                              End Sub)
+                                                                             Tap(list.dgPatientDoctorSummary)
+                                                                         End Sub)
+                                   Tap(summary.dgPatientDoctor)
+                               End Sub)
+    End Sub
+
     <Fact>
     Public Sub AppointmentIsEditedFromThePatientsList()
-        Dim shown As New List(Of Date)
+        Dim shown As New List(Of Object)
         Dim messages As New List(Of String)
         Run(Sub()
                 Dim main As frmMain = MainWindowWithRecords()
+                AddAppointment(main, 1, 2, #3/6/2027 9:00:00 AM#)
                 AddAppointment(main, 0, 1, #3/5/2027 2:30:00 PM#)
-                OpenPatient(main, 0, Sub(summary)
-                                         WhenShown(Of frmPatientDoctorSummary)(Sub(list)
-                                                                                   WhenShown(Of frmEditAppointment)(Sub(frm)
-                                                                                                                        shown.Add(frm.dtpAppointmentDate.Value.Date)
-                                                                                                                        shown.Add(frm.dtpAppointmentTime.Value)
-                                                                                                                        frm.dtpAppointmentTime.Value = #1/1/2000 4:45:00 PM#
-                                                                                                                        WhenMessage(messages)
-                                                                                                                        Choose(frm, "Close")
-                                                                                                                    End Sub)
-                                                                                   Tap(list.dgPatientDoctorSummary)
-                                                                               End Sub)
-                                         Tap(summary.dgPatientDoctor)
-                                     End Sub)
+                EditAppointment(main, 1, #1/1/2000 10:15:00 AM#, shown, messages)
+                EditAppointment(main, 0, #1/1/2000 4:45:00 PM#, shown, messages)
             End Sub)
-        Assert.Equal(#3/5/2027#, shown(0))
-        Assert.Equal("14:30", shown(1).ToString("HH:mm"))
-        Assert.Equal({"1 record updated"}, messages)
-        Assert.Equal(#1/1/2000 4:45:00 PM#, Query("SELECT AppointmentTime FROM tblDoctorPatient").Rows(0)(0))
+        Assert.Equal({2, 2, #3/6/2027#, "09:00", 1, 1, #3/5/2027#, "14:30"}, shown)
+        Assert.Equal({"1 record updated", "1 record updated"}, messages)
+        Dim rows As DataRowCollection = Query("SELECT PatientID, DoctorID, AppointmentTime FROM tblDoctorPatient").Rows
+        Assert.Equal({2, 2, #1/1/2000 10:15:00 AM#}, rows(0).ItemArray)
+        Assert.Equal({1, 1, #1/1/2000 4:45:00 PM#}, rows(1).ItemArray)
     End Sub
 
 End Class

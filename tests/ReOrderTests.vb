@@ -46,46 +46,46 @@ Public Class ReOrderTests
         Assert.Equal({1, 3, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, 1L}, rows(1).ItemArray)
     End Sub
 
-    ' Adds a re-order, then edits it from Show Reorders: the list and the form as shown.
-    Private Shared Function AddAndEdit(ByVal main As frmMain, ByVal messages As List(Of String)) As List(Of Object)
-        Dim shown As New List(Of Object)
-        AddReOrder(main, AddressOf ChooseAll)
+    ' Edits the re-order in the given row of Show Reorders: the list and the form as shown go to
+    ' shown, and Close saves a new quantity.
+    Private Shared Sub EditReOrder(ByVal main As frmMain, ByVal row As Integer, ByVal shown As List(Of Object), ByVal messages As List(Of String))
         OpenPatient(main, 0, Sub(summary)
                                  WhenShown(Of frmReOrderSummary)(Sub(list)
-                                                                     shown.Add(CType(list.dgReOrderSummary.DataSource, DataTable).Rows(0)("PharmacyName"))
+                                                                     shown.Add(CType(list.dgReOrderSummary.DataSource, DataTable).Rows(row)("MedicationTitle"))
                                                                      WhenShown(Of frmReOrderMedication)(Sub(frm)
                                                                                                             shown.AddRange({frm.cmbMedication.SelectedValue, frm.cmbDoctor.SelectedValue, frm.cmbPharmacy.SelectedValue})
                                                                                                             frm.txtFillQuantity.Text = "56"
                                                                                                             WhenMessage(messages)
                                                                                                             Choose(frm, "Close")
                                                                                                         End Sub)
+                                                                     list.dgReOrderSummary.CurrentCell = New DataGridCell(row, 1)
                                                                      Tap(list.dgReOrderSummary)
                                                                  End Sub)
                                  Choose(summary, "Patient", "Show Reorders")
                              End Sub)
-        Return shown
-    End Function
-
-    <Fact>
-    Public Sub ReOrderIsEditedFromTheList()
-        Dim shown As List(Of Object) = Nothing
-        Dim messages As New List(Of String)
-        Run(Sub() shown = AddAndEdit(MainWindowWithRecords(), messages))
-        Assert.Equal({"Boots", 2, 2, 1}, shown)
-        Assert.Equal({"1 record updated"}, messages)
-        Assert.Equal(56, Assert.Single(ReOrders().Rows)("RefillQty"))
     End Sub
 
+    ' Edits a re-order, adds another, and edits that one.
     <Fact>
-    Public Sub NewReOrderAfterAnEditAddsARow()
+    Public Sub ReOrderIsEditedFromTheList()
+        Dim shown As New List(Of Object)
+        Dim messages As New List(Of String)
         Run(Sub()
                 Dim main As frmMain = MainWindowWithRecords()
-                AddAndEdit(main, New List(Of String))
-                AddReOrder(main, Sub(frm) frm.cmbMedication.SelectedValue = 3)
+                AddReOrder(main, AddressOf ChooseAll)
+                EditReOrder(main, 0, shown, messages)
+                AddReOrder(main, Sub(frm)
+                                     frm.cmbMedication.SelectedValue = 3
+                                     frm.cmbDoctor.SelectedValue = 1
+                                     frm.cmbPharmacy.SelectedValue = 1
+                                 End Sub)
+                EditReOrder(main, 1, shown, messages)
             End Sub)
+        Assert.Equal({"Statin", 2, 2, 1, "Insulin", 3, 1, 1}, shown)
+        Assert.Equal({"1 record updated", "1 record updated"}, messages)
         Dim rows As DataRowCollection = ReOrders().Rows
-        Assert.Equal(2, rows.Count)
-        Assert.Equal({56, 3}, {rows(0)("RefillQty"), rows(1)("MedicationID")})
+        Assert.Equal({56, 2, 2}, {rows(0)("RefillQty"), rows(0)("MedicationID"), rows(0)("DoctorID")})
+        Assert.Equal({56, 3, 1}, {rows(1)("RefillQty"), rows(1)("MedicationID"), rows(1)("DoctorID")})
     End Sub
 
 End Class

@@ -86,6 +86,7 @@ Public Class frmEditAppointment
         command = New SqlCeCommand(sql, connection)
         command.Parameters.AddWithValue("@DoctorPatientID", cntAppointment)
         adapter.SelectCommand = command
+        dtAppointment.Clear()
         adapter.Fill(dtAppointment)
 
         ' Column indexes follow the SELECT order: 1 DoctorID, 2 SurgeryID, 3 PatientID. Rows(0)

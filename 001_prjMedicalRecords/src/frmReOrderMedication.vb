@@ -187,6 +187,7 @@ Public Class frmReOrderMedication
                 sql = sql & " WHERE (tblReOrderMedication.ReorderID = " & cntPatientMedication & ")"
                 command = New SqlCeCommand(sql, connection)
                 adapter.SelectCommand = command
+                dtReorderDetail.Clear()
                 adapter.Fill(dtReorderDetail)
         
                 ' The item indexes follow the SELECT column order: 0 MedicationID, 1 PatientID, 2
