@@ -15,9 +15,24 @@ Public Class AppointmentTests
                                End Sub)
     End Sub
 
+    ' Close with no doctor chosen asks for one and saves nothing; with one it saves the appointment.
     <Fact>
     Public Sub AppointmentIsAddedForThePatient()
-        Run(Sub() AddAppointment(MainWindowWithRecords(), 1, 2, #3/5/2027 2:30:00 PM#))
+        Dim messages As New List(Of String)
+        Run(Sub()
+                Dim main As frmMain = MainWindowWithRecords()
+                OpenPatient(main, 1, Sub(summary)
+                                         WhenShown(Of frmAddAppointment)(Sub(frm)
+                                                                             WhenMessage(messages)
+                                                                             Choose(frm, "Close")
+                                                                             Choose(frm, "Cancel")
+                                                                         End Sub)
+                                         Choose(summary, "Patient", "Add Appointment")
+                                     End Sub)
+                AddAppointment(main, 1, 2, #3/5/2027 2:30:00 PM#)
+            End Sub)
+        Assert.Equal({"Choose a patient and a doctor"}, messages)
+        Assert.Equal(1, Query("SELECT * FROM tblDoctorPatient").Rows.Count)
         Dim row As DataRow = Query("SELECT PatientID, DoctorID, SurgeryID, AppointmentDate, AppointmentTime FROM tblDoctorPatient").Rows(0)
         Assert.Equal({2, 2, 2}, {row(0), row(1), row(2)})
         Assert.Equal(#3/5/2027#, row(3))
@@ -57,12 +72,20 @@ Public Class AppointmentTests
                                End Sub)
     End Sub
 
+    ' A tap on the empty list opens nothing; a tap on an appointment edits it.
     <Fact>
     Public Sub AppointmentIsEditedFromThePatientsList()
         Dim shown As New List(Of Object)
         Dim messages As New List(Of String)
         Run(Sub()
                 Dim main As frmMain = MainWindowWithRecords()
+                OpenPatient(main, 0, Sub(summary)
+                                         WhenShown(Of frmPatientDoctorSummary)(Sub(list)
+                                                                                   Tap(list.dgPatientDoctorSummary)
+                                                                                   Choose(list, "Close")
+                                                                               End Sub)
+                                         Tap(summary.dgPatientDoctor)
+                                     End Sub)
                 AddAppointment(main, 1, 2, #3/6/2027 9:00:00 AM#)
                 AddAppointment(main, 0, 1, #3/5/2027 2:30:00 PM#)
                 EditAppointment(main, 1, #1/1/2000 10:15:00 AM#, shown, messages)

@@ -15,19 +15,42 @@ Public Class PatientMedicationTests
                                End Sub)
     End Sub
 
+    ' Close with no medicine chosen asks for one and saves nothing; with one it saves it.
     <Fact>
     Public Sub MedicationIsAddedForThePatient()
-        Run(Sub() AddMedication(MainWindowWithRecords(), 1, 3))
+        Dim messages As New List(Of String)
+        Run(Sub()
+                Dim main As frmMain = MainWindowWithRecords()
+                OpenPatient(main, 1, Sub(summary)
+                                         WhenShown(Of frmAddPatientMedication)(Sub(frm)
+                                                                                   WhenMessage(messages)
+                                                                                   Choose(frm, "Close")
+                                                                                   Choose(frm, "Cancel")
+                                                                               End Sub)
+                                         Choose(summary, "Patient", "Add Medication")
+                                     End Sub)
+                AddMedication(main, 1, 3)
+            End Sub)
+        Assert.Equal({"Choose a patient and a medicine"}, messages)
+        Assert.Equal(1, Query("SELECT * FROM tblPatientMedication").Rows.Count)
         Dim row As DataRow = Query("SELECT PatientID, MedicationID, Active, InitialStock, DailyQuantity, StartDate FROM tblPatientMedication").Rows(0)
         Assert.Equal({2, 3, True, 28, 2, #4/1/2027#}, row.ItemArray)
     End Sub
 
+    ' A tap on the empty list opens nothing; a tap on a medication edits it.
     <Fact>
     Public Sub MedicationIsEditedFromThePatientsList()
         Dim shown As New List(Of Object)
         Dim messages As New List(Of String)
         Run(Sub()
                 Dim main As frmMain = MainWindowWithRecords()
+                OpenPatient(main, 0, Sub(summary)
+                                         WhenShown(Of frmPatientMedicationSummary)(Sub(list)
+                                                                                       Tap(list.dgPatientMedicationSummary)
+                                                                                       Choose(list, "Close")
+                                                                                   End Sub)
+                                         Tap(summary.dgPatientMedication)
+                                     End Sub)
                 AddMedication(main, 0, 2)
                 OpenPatient(main, 0, Sub(summary)
                                          WhenShown(Of frmPatientMedicationSummary)(Sub(list)

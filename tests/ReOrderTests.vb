@@ -46,46 +46,58 @@ Public Class ReOrderTests
         Assert.Equal({1, 3, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, 1L}, rows(1).ItemArray)
     End Sub
 
-    ' Edits the re-order in the given row of Show Reorders: the list and the form as shown go to
-    ' shown, and Close saves a new quantity.
-    Private Shared Sub EditReOrder(ByVal main As frmMain, ByVal row As Integer, ByVal shown As List(Of Object), ByVal messages As List(Of String))
+    ' Edits the re-order in the given row of Show Reorders, changing only its doctor: the list and
+    ' the form as shown go to shown, then the count of rows the list holds after the edit.
+    Private Shared Sub EditReOrder(ByVal main As frmMain, ByVal row As Integer, ByVal doctorID As Integer, _
+            ByVal shown As List(Of Object), ByVal messages As List(Of String))
         OpenPatient(main, 0, Sub(summary)
                                  WhenShown(Of frmReOrderSummary)(Sub(list)
-                                                                     shown.Add(CType(list.dgReOrderSummary.DataSource, DataTable).Rows(row)("MedicationTitle"))
+                                                                     Dim table As DataTable = CType(list.dgReOrderSummary.DataSource, DataTable)
+                                                                     shown.Add(table.Rows(row)("MedicationTitle"))
                                                                      WhenShown(Of frmReOrderMedication)(Sub(frm)
-                                                                                                            shown.AddRange({frm.cmbMedication.SelectedValue, frm.cmbDoctor.SelectedValue, frm.cmbPharmacy.SelectedValue})
-                                                                                                            frm.txtFillQuantity.Text = "56"
+                                                                                                            shown.AddRange({frm.cmbMedication.SelectedValue, frm.cmbDoctor.SelectedValue, frm.cmbPharmacy.SelectedValue, frm.txtFillQuantity.Text})
+                                                                                                            frm.cmbDoctor.SelectedValue = doctorID
                                                                                                             WhenMessage(messages)
                                                                                                             Choose(frm, "Close")
                                                                                                         End Sub)
                                                                      list.dgReOrderSummary.CurrentCell = New DataGridCell(row, 1)
                                                                      Tap(list.dgReOrderSummary)
+                                                                     shown.Add(table.Rows.Count)
                                                                  End Sub)
                                  Choose(summary, "Patient", "Show Reorders")
                              End Sub)
     End Sub
 
-    ' Edits a re-order, adds another, and edits that one.
+    ' A tap on the empty list opens nothing. Then a re-order's doctor is edited, another is added,
+    ' and that one is edited: each edit keeps the dates and quantity it does not touch.
     <Fact>
     Public Sub ReOrderIsEditedFromTheList()
         Dim shown As New List(Of Object)
         Dim messages As New List(Of String)
         Run(Sub()
                 Dim main As frmMain = MainWindowWithRecords()
+                OpenPatient(main, 0, Sub(summary)
+                                         WhenShown(Of frmReOrderSummary)(Sub(list)
+                                                                             Tap(list.dgReOrderSummary)
+                                                                             Choose(list, "Close")
+                                                                         End Sub)
+                                         Choose(summary, "Patient", "Show Reorders")
+                                     End Sub)
                 AddReOrder(main, AddressOf ChooseAll)
-                EditReOrder(main, 0, shown, messages)
+                EditReOrder(main, 0, 1, shown, messages)
                 AddReOrder(main, Sub(frm)
                                      frm.cmbMedication.SelectedValue = 3
                                      frm.cmbDoctor.SelectedValue = 1
                                      frm.cmbPharmacy.SelectedValue = 1
+                                     frm.txtFillQuantity.Text = ""
                                  End Sub)
-                EditReOrder(main, 1, shown, messages)
+                EditReOrder(main, 1, 2, shown, messages)
             End Sub)
-        Assert.Equal({"Statin", 2, 2, 1, "Insulin", 3, 1, 1}, shown)
+        Assert.Equal({"Statin", 2, 2, 1, "28", 1, "Insulin", 3, 1, 1, "", 2}, shown)
         Assert.Equal({"1 record updated", "1 record updated"}, messages)
         Dim rows As DataRowCollection = ReOrders().Rows
-        Assert.Equal({56, 2, 2}, {rows(0)("RefillQty"), rows(0)("MedicationID"), rows(0)("DoctorID")})
-        Assert.Equal({56, 3, 1}, {rows(1)("RefillQty"), rows(1)("MedicationID"), rows(1)("DoctorID")})
+        Assert.Equal({1, 2, 1, 1, 1, filled, 28, 0L}, rows(0).ItemArray)
+        Assert.Equal({1, 3, 2, DBNull.Value, 1, DBNull.Value, DBNull.Value, 1L}, rows(1).ItemArray)
     End Sub
 
 End Class

@@ -81,8 +81,7 @@ Public Class RecordTests
     Public Sub FocusingAFieldRaisesTheKeyboardAndScrollsToIt()
         Dim heights As New List(Of Integer)
         Run(Sub()
-                Dim main As frmMain = MainWindow()
-                main.tabMain.SelectedIndex = 0
+                Dim main As frmMain = MainWindowWithRecords()
                 WhenShown(Of frmAddPatient)(Sub(frm)
                                                 frm.txtPatientMobileNo.Focus()
                                                 heights.Add(If(frm.InputPanel1.Enabled, frm.Panel1.Height, 0))
@@ -90,10 +89,25 @@ Public Class RecordTests
                                                 Choose(frm, "Cancel")
                                             End Sub)
                 Choose(main, "Add")
+                ' The reused edit form, scrolled down on its first open, opens at the top again.
+                main.lstPatient.SelectedIndex = 0
+                For open As Integer = 1 To 2
+                    WhenShown(Of frmSummaryPatient)(Sub(frm) Choose(frm, "Patient", "Edit Details"))
+                    WhenShown(Of frmEditPatient)(Sub(frm)
+                                                     heights.Add(frm.Panel1.AutoScrollPosition.Y)
+                                                     frm.PatientMobileNoTextBox.Focus()
+                                                     heights.Add(frm.Panel1.AutoScrollPosition.Y)
+                                                     Choose(frm, "Close")
+                                                 End Sub)
+                    Choose(main, "View")
+                Next
             End Sub)
         ' The field sits at 193 to 219, under the keyboard until the panel scrolls.
         Assert.Equal(188, heights(0))
         Assert.InRange(heights(1), 0, 188)
+        ' The second open starts where the first did, at the first field, not at the mobile number.
+        Assert.NotEqual(heights(2), heights(3))
+        Assert.Equal(heights(2), heights(4))
     End Sub
 
     ' Cancel with a patient listed: the closed form's date picker must not take that patient's date.

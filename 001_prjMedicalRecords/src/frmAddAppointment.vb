@@ -20,28 +20,36 @@ Public Class frmAddAppointment
                                dtpAppointmentTime.Value.ToString("mm") & ":" & _
                                dtpAppointmentTime.Value.ToString("ss")
 
+        ' The lists find an appointment through its patient and doctor, so both must be chosen.
+        If cmbPatient.SelectedValue Is Nothing OrElse cmbDoctor.SelectedValue Is Nothing Then
+            MessageBox.Show("Choose a patient and a doctor")
+            Exit Sub
+        End If
+
         strConnDetailsString = "Persist Security Info=False; Data Source=" + strStartUp + "\MedicalRecords.sdf"
 
         sqlcnDetailsConnection = New SqlCeConnection(strConnDetailsString)
         sqlcnDetailsConnection.Open()
+        Try
+            strSQLDetailsString = "INSERT INTO tblDoctorPatient (PatientID, DoctorID, SurgeryID,AppointmentDate,AppointmentTime)"
+            strSQLDetailsString = strSQLDetailsString & " VALUES (@PatientID, @DoctorID, @SurgeryID, @AppointmentDate, @AppointmentTime)"
 
-        strSQLDetailsString = "INSERT INTO tblDoctorPatient (PatientID, DoctorID, SurgeryID,AppointmentDate,AppointmentTime)"
-        strSQLDetailsString = strSQLDetailsString & " VALUES (@PatientID, @DoctorID, @SurgeryID, @AppointmentDate, @AppointmentTime)"
+            sqlcmdDetailsCommand = New SqlCeCommand(strSQLDetailsString, sqlcnDetailsConnection)
+            sqlcmdDetailsCommand.Parameters.Add(New SqlCeParameter("@PatientID", Val(cmbPatient.SelectedValue)))
+            sqlcmdDetailsCommand.Parameters.Add(New SqlCeParameter("@DoctorID", Val(cmbDoctor.SelectedValue)))
+            sqlcmdDetailsCommand.Parameters.Add(New SqlCeParameter("@SurgeryID", Val(cmbSurgery.SelectedValue)))
+            sqlcmdDetailsCommand.Parameters.Add(New SqlCeParameter("@AppointmentDate", strSurgeryDate))
+            sqlcmdDetailsCommand.Parameters.Add(New SqlCeParameter("@AppointmentTime", strSurgeryTime))
 
-        sqlcmdDetailsCommand = New SqlCeCommand(strSQLDetailsString, sqlcnDetailsConnection)
-        sqlcmdDetailsCommand.Parameters.Add(New SqlCeParameter("@PatientID", Val(cmbPatient.SelectedValue)))
-        sqlcmdDetailsCommand.Parameters.Add(New SqlCeParameter("@DoctorID", Val(cmbDoctor.SelectedValue)))
-        sqlcmdDetailsCommand.Parameters.Add(New SqlCeParameter("@SurgeryID", Val(cmbSurgery.SelectedValue)))
-        sqlcmdDetailsCommand.Parameters.Add(New SqlCeParameter("@AppointmentDate", strSurgeryDate))
-        sqlcmdDetailsCommand.Parameters.Add(New SqlCeParameter("@AppointmentTime", strSurgeryTime))
-
-        sqlResult = sqlcmdDetailsCommand.ExecuteNonQuery()
-        ' A single-row insert reports 1 affected row; any other count is shown as a failure, but
-        ' the form still closes.
-        If sqlResult <> 1 Then
-            MessageBox.Show("Update failed")
-        End If
-        sqlcnDetailsConnection.Close()
+            sqlResult = sqlcmdDetailsCommand.ExecuteNonQuery()
+            ' A single-row insert reports 1 affected row; any other count is shown as a failure, but
+            ' the form still closes.
+            If sqlResult <> 1 Then
+                MessageBox.Show("Update failed")
+            End If
+        Finally
+            sqlcnDetailsConnection.Close()
+        End Try
         ' Cleared so the next opening of this form does not preselect the patient.
         AddAppointment = False
 

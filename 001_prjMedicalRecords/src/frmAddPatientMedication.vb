@@ -18,24 +18,33 @@ Public Class frmAddPatientMedication
         strStartDate = "'" & Me.dtpStartDate.value.ToString("yyyy")
         strStartDate = strStartDate & Me.dtpStartDate.value.ToString("MM")
         strStartDate = strStartDate & Me.dtpStartDate.value.ToString("dd") & "'"
+        ' The lists find a patient's medication through its patient and medicine, so both must be
+        ' chosen.
+        If cmbPatient.SelectedValue Is Nothing OrElse cmbMedication.SelectedValue Is Nothing Then
+            MessageBox.Show("Choose a patient and a medicine")
+            Exit Sub
+        End If
         sqlString = "Persist Security Info=False; Data Source=" & strStartUp & "\MedicalRecords.sdf"
         'open the connection
         dbConn = New SqlCeConnection(sqlString)
         dbConn.Open()
-        'insert the new patient medication
-        strSQL = "INSERT INTO tblPatientMedication (PatientID, MedicationID, StartDate, InitialStock, DailyQuantity, Active)"
-        ' Val gives 0 for text with no leading number, so a blank or non-numeric entry is stored
-        ' as 0; "12abc" gives 12.
-        strSQL = strSQL & " VALUES (" & Val(cmbPatient.SelectedValue) & "," & Val(cmbMedication.SelectedValue) & ","
-        ' CheckState is written as its number: 1 when checked, 0 when not.
-        strSQL = strSQL & strStartDate & "," & Val(Me.txtInitialValue.Text) & "," & Val(Me.txtDailyQuantity.Text) & "," & Me.chkActive.CheckState & ")"
-        sqlComm = New SqlCeCommand(strSQL, dbConn)
-        sqlResult = sqlComm.ExecuteNonQuery()
-        ' A single-row INSERT should report exactly one affected row.
-        If sqlResult <> 1 Then
-            MessageBox.Show("Update failed")
-        End If
-        dbConn.Close()
+        Try
+            'insert the new patient medication
+            strSQL = "INSERT INTO tblPatientMedication (PatientID, MedicationID, StartDate, InitialStock, DailyQuantity, Active)"
+            ' Val gives 0 for text with no leading number, so a blank or non-numeric entry is stored
+            ' as 0; "12abc" gives 12.
+            strSQL = strSQL & " VALUES (" & Val(cmbPatient.SelectedValue) & "," & Val(cmbMedication.SelectedValue) & ","
+            ' CheckState is written as its number: 1 when checked, 0 when not.
+            strSQL = strSQL & strStartDate & "," & Val(Me.txtInitialValue.Text) & "," & Val(Me.txtDailyQuantity.Text) & "," & Me.chkActive.CheckState & ")"
+            sqlComm = New SqlCeCommand(strSQL, dbConn)
+            sqlResult = sqlComm.ExecuteNonQuery()
+            ' A single-row INSERT should report exactly one affected row.
+            If sqlResult <> 1 Then
+                MessageBox.Show("Update failed")
+            End If
+        Finally
+            dbConn.Close()
+        End Try
         AddMedication = False
         Me.Close()
 

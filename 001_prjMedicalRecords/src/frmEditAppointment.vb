@@ -24,32 +24,33 @@ Public Class frmEditAppointment
             "\MedicalRecords.sdf"
         connection = New SqlCeConnection(connString)
         connection.Open()
+        Try
+            '-- Create a command which updates the appointment
+            command = connection.CreateCommand()
+            sql = "UPDATE tblDoctorPatient "
+            sql += "SET PatientID = @PatientID"
+            sql += ", DoctorID = @DoctorID"
+            sql += ", SurgeryID = @SurgeryID"
+            sql += ", AppointmentDate = @AppointmentDate"
+            sql += ", AppointmentTime = @AppointmentTime"
+            sql += " WHERE tblDoctorPatient.DoctorPatientID = @DoctorPatientID"
+            command = New SqlCeCommand(sql, connection)
+            ' Val returns a Double, so each ID is sent as a Double.
+            command.Parameters.AddWithValue("@PatientID", Val(cmbPatient.SelectedValue))
+            command.Parameters.AddWithValue("@DoctorID", Val(cmbDoctor.SelectedValue))
+            command.Parameters.AddWithValue("@SurgeryID", Val(cmbSurgery.SelectedValue))
+            command.Parameters.AddWithValue("@AppointmentDate", dteDate)
+            command.Parameters.AddWithValue("@AppointmentTime", dteTime)
+            command.Parameters.AddWithValue("@DoctorPatientID", cntAppointment)
 
-        '-- Create a command which updates the appointment
-        command = connection.CreateCommand()
-        sql = "UPDATE tblDoctorPatient "
-        sql += "SET PatientID = @PatientID"
-        sql += ", DoctorID = @DoctorID"
-        sql += ", SurgeryID = @SurgeryID"
-        sql += ", AppointmentDate = @AppointmentDate"
-        sql += ", AppointmentTime = @AppointmentTime"
-        sql += " WHERE tblDoctorPatient.DoctorPatientID = @DoctorPatientID"
-        command = New SqlCeCommand(sql, connection)
-        ' Val returns a Double, so each ID is sent as a Double.
-        command.Parameters.AddWithValue("@PatientID", Val(cmbPatient.SelectedValue))
-        command.Parameters.AddWithValue("@DoctorID", Val(cmbDoctor.SelectedValue))
-        command.Parameters.AddWithValue("@SurgeryID", Val(cmbSurgery.SelectedValue))
-        command.Parameters.AddWithValue("@AppointmentDate", dteDate)
-        command.Parameters.AddWithValue("@AppointmentTime", dteTime)
-        command.Parameters.AddWithValue("@DoctorPatientID", cntAppointment)
+            '-- Update the appointment in the database
+            sqlResult = command.ExecuteNonQuery()
 
-        '-- Update the appointment in the database
-        sqlResult = command.ExecuteNonQuery()
-
-        ' Shows 0 when no row has this DoctorPatientID.
-        MessageBox.Show(sqlResult & " record updated")
-
-        connection.Close()
+            ' Shows 0 when no row has this DoctorPatientID.
+            MessageBox.Show(sqlResult & " record updated")
+        Finally
+            connection.Close()
+        End Try
         Me.Close()
 
     End Sub
@@ -81,6 +82,7 @@ Public Class frmEditAppointment
         sql += " FROM tblDoctorPatient"
         sql += " WHERE tblDoctorPatient.DoctorPatientID = @DoctorPatientID"
 
+        connection.Close()
         connection = New SqlCeConnection(connString)
         connection.Open()
         command = New SqlCeCommand(sql, connection)
@@ -88,6 +90,7 @@ Public Class frmEditAppointment
         adapter.SelectCommand = command
         dtAppointment.Clear()
         adapter.Fill(dtAppointment)
+        connection.Close()
 
         ' Column indexes follow the SELECT order: 1 DoctorID, 2 SurgeryID, 3 PatientID. Rows(0)
         ' needs the appointment to exist, or this throws.

@@ -12,9 +12,11 @@ Public Class frmEditPatient
             defaultInstance = New frmEditPatient
             defaultInstance.TblPatientBindingSource.DataSource = bindingSource
         End If
-        defaultInstance.PatientFirstNameTextBox.Focus()
-        ' Resets the form's scroll so each open starts at the top.
+        ' The first name takes the focus when the form shows; Focus would not take on the hidden form.
+        defaultInstance.ActiveControl = defaultInstance.PatientFirstNameTextBox
+        ' Resets the form's and the panel's scroll so each open starts at the top.
         defaultInstance.AutoScrollPosition = New Point(0, 0)
+        defaultInstance.Panel1.AutoScrollPosition = New Point(0, 0)
         defaultInstance.TblPatientBindingSource.Position = bindingSource.Position
         Cursor.Current = Cursors.Default
         Return defaultInstance

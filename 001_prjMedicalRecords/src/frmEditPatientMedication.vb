@@ -19,32 +19,35 @@ Public Class frmEditPatientMedication
         strStartUp & "\MedicalRecords.sdf"
         connection = New SqlCeConnection(connString)
         connection.Open()
-        sql = "UPDATE tblPatientMedication "
-        sql = sql & "SET PatientID = @PatientID"
-        sql = sql & ", MedicationID = @MedicationID"
-        sql = sql & ", StartDate = @StartDate"
-        sql = sql & ", Active = @Active"
-        sql = sql & ", DailyQuantity = @DailyQuantity"
-        sql = sql & ", InitialStock = @InitialStock"
+        Try
+            sql = "UPDATE tblPatientMedication "
+            sql = sql & "SET PatientID = @PatientID"
+            sql = sql & ", MedicationID = @MedicationID"
+            sql = sql & ", StartDate = @StartDate"
+            sql = sql & ", Active = @Active"
+            sql = sql & ", DailyQuantity = @DailyQuantity"
+            sql = sql & ", InitialStock = @InitialStock"
 
-        sql = sql & " WHERE tblPatientMedication.PatientMedicationID = @PatientMedicationID"
+            sql = sql & " WHERE tblPatientMedication.PatientMedicationID = @PatientMedicationID"
 
-        command = New SqlCeCommand(sql, connection)
-        command.Parameters.AddWithValue("@PatientID", Val(cmbPatient.SelectedValue))
-        command.Parameters.AddWithValue("@MedicationID", Val(cmbMedication.SelectedValue))
-        ' Only the date part is saved, so the time of day is dropped.
-        command.Parameters.AddWithValue("@StartDate", dtpStartDate.Value.Date)
-        command.Parameters.AddWithValue("@Active", CInt(chkActive.CheckState))
-        ' Val reads the leading number and gives 0 for empty text, so "5 tabs" saves 5 and a blank
-        ' box saves 0.
-        command.Parameters.AddWithValue("@DailyQuantity", Val(txtDailyQuantity.Text))
-        command.Parameters.AddWithValue("@InitialStock", Val(txtInitialValue.Text))
-        command.Parameters.AddWithValue("@PatientMedicationID", cntPatientMedication)
-        sqlResult = command.ExecuteNonQuery()
-        ' The count is 0 when no row has that PatientMedicationID. The form still closes either
-        ' way.
-        MessageBox.Show(sqlResult & " record updated")
-        connection.Close()
+            command = New SqlCeCommand(sql, connection)
+            command.Parameters.AddWithValue("@PatientID", Val(cmbPatient.SelectedValue))
+            command.Parameters.AddWithValue("@MedicationID", Val(cmbMedication.SelectedValue))
+            ' Only the date part is saved, so the time of day is dropped.
+            command.Parameters.AddWithValue("@StartDate", dtpStartDate.Value.Date)
+            command.Parameters.AddWithValue("@Active", CInt(chkActive.CheckState))
+            ' Val reads the leading number and gives 0 for empty text, so "5 tabs" saves 5 and a blank
+            ' box saves 0.
+            command.Parameters.AddWithValue("@DailyQuantity", Val(txtDailyQuantity.Text))
+            command.Parameters.AddWithValue("@InitialStock", Val(txtInitialValue.Text))
+            command.Parameters.AddWithValue("@PatientMedicationID", cntPatientMedication)
+            sqlResult = command.ExecuteNonQuery()
+            ' The count is 0 when no row has that PatientMedicationID. The form still closes either
+            ' way.
+            MessageBox.Show(sqlResult & " record updated")
+        Finally
+            connection.Close()
+        End Try
 
         Me.Close()
     End Sub
@@ -82,12 +85,14 @@ Public Class frmEditPatientMedication
         sql = sql & " FROM tblPatientMedication"
         sql = sql & " WHERE tblPatientMedication.PatientMedicationID = @PatientMedicationID"
 
+        connection.Close()
         connection = New SqlCeConnection(connString)
         connection.Open()
         command = New SqlCeCommand(sql, connection)
         command.Parameters.AddWithValue("@PatientMedicationID", cntPatientMedication)
         adapter.SelectCommand = command
         adapter.Fill(dtPatientMedication)
+        connection.Close()
 
         ' If no row matches, Rows(0) throws.
         cmbMedication.SelectedValue = dtPatientMedication.Rows(0).Item(1)

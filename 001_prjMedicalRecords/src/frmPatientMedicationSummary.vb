@@ -32,77 +32,77 @@ Public Class frmPatientMedicationSummary
         "Persist Security Info=False; Data Source=" & strStartUp & "\MedicalRecords.sdf"
         cntSQL = New SqlCeConnection(strConnection)
         cntSQL.Open()
+        Try
+            Dim cs As New DataGridTableStyle
+            Dim col As New DataGridTextBoxColumn
+
+            strSQL = "SELECT tblPatientMedication.PatientMedicationID, tblMedication.MedicationTitle, tblMedication.MedicationStrength, tblPatientMedication.Active, tblPatientMedication.DailyQuantity, tblPatientMedication.StartDate "
+            strSQL = strSQL & "FROM tblPatientMedication INNER JOIN "
+            strSQL = strSQL & "tblMedication ON tblPatientMedication.MedicationID = tblMedication.MedicationID "
+            strSQL = strSQL & "WHERE tblPatientMedication.PatientID = @PatientID"
+            cmdSQL = New SqlCeCommand(strSQL, cntSQL)
+            cmdSQL.Parameters.AddWithValue("@PatientID", cntPatient)
+            adpSQL.SelectCommand = cmdSQL
+            adpSQL.Fill(dtPatientMedicationSummary)
+
+            dgPatientMedicationSummary.Width = ScreenWidth
+            dgPatientMedicationSummary.Height = UseableScreen / 2
+            dgPatientMedicationSummary.Top = 30
+            dgPatientMedicationSummary.Left = 0
+
+            ' The style only takes effect while MappingName matches the bound table's TableName, and
+            ' this table is never given a name.
+            cs.MappingName = ""
+            If dgPatientMedicationSummary.TableStyles.Count = 0 Then dgPatientMedicationSummary.TableStyles.Add(cs)
+            col = New DataGridTextBoxColumn()
+            col.MappingName = "PatientMedicationID"
+            col.HeaderText = "ID"
+            col.Width = 10
+            cs.GridColumnStyles.Add(col)
+
+            col = New DataGridTextBoxColumn()
+            col.MappingName = "MedicationTitle"
+            col.HeaderText = "Medication"
+            ' Widths total 1.8 times the grid width (for 240: 144 + 4 × 72 = 432 pixels), so the grid
+            ' scrolls sideways.
+            col.Width = dgPatientMedicationSummary.Width * 0.6
+            cs.GridColumnStyles.Add(col)
+
+            col = New DataGridTextBoxColumn()
+            col.MappingName = "MedicationStrength"
+            col.HeaderText = "Strength"
+            col.Width = dgPatientMedicationSummary.Width * 0.3
+            cs.GridColumnStyles.Add(col)
 
 
-        Dim cs As New DataGridTableStyle
-        Dim col As New DataGridTextBoxColumn
-
-        strSQL = "SELECT tblPatientMedication.PatientMedicationID, tblMedication.MedicationTitle, tblMedication.MedicationStrength, tblPatientMedication.Active, tblPatientMedication.DailyQuantity, tblPatientMedication.StartDate "
-        strSQL = strSQL & "FROM tblPatientMedication INNER JOIN "
-        strSQL = strSQL & "tblMedication ON tblPatientMedication.MedicationID = tblMedication.MedicationID "
-        strSQL = strSQL & "WHERE tblPatientMedication.PatientID = @PatientID"
-        cmdSQL = New SqlCeCommand(strSQL, cntSQL)
-        cmdSQL.Parameters.AddWithValue("@PatientID", cntPatient)
-        adpSQL.SelectCommand = cmdSQL
-        adpSQL.Fill(dtPatientMedicationSummary)
-
-        dgPatientMedicationSummary.Width = ScreenWidth
-        dgPatientMedicationSummary.Height = UseableScreen / 2
-        dgPatientMedicationSummary.Top = 30
-        dgPatientMedicationSummary.Left = 0
-
-        ' The style only takes effect while MappingName matches the bound table's TableName, and
-        ' this table is never given a name.
-        cs.MappingName = ""
-        If dgPatientMedicationSummary.TableStyles.Count = 0 Then dgPatientMedicationSummary.TableStyles.Add(cs)
-        col = New DataGridTextBoxColumn()
-        col.MappingName = "PatientMedicationID"
-        col.HeaderText = "ID"
-        col.Width = 10
-        cs.GridColumnStyles.Add(col)
-
-        col = New DataGridTextBoxColumn()
-        col.MappingName = "MedicationTitle"
-        col.HeaderText = "Medication"
-        ' Widths total 1.8 times the grid width (for 240: 144 + 4 × 72 = 432 pixels), so the grid
-        ' scrolls sideways.
-        col.Width = dgPatientMedicationSummary.Width * 0.6
-        cs.GridColumnStyles.Add(col)
-
-        col = New DataGridTextBoxColumn()
-        col.MappingName = "MedicationStrength"
-        col.HeaderText = "Strength"
-        col.Width = dgPatientMedicationSummary.Width * 0.3
-        cs.GridColumnStyles.Add(col)
+            col = New DataGridTextBoxColumn()
+            col.MappingName = "Active"
+            col.HeaderText = "Active"
+            col.Width = dgPatientMedicationSummary.Width * 0.3
+            cs.GridColumnStyles.Add(col)
 
 
-        col = New DataGridTextBoxColumn()
-        col.MappingName = "Active"
-        col.HeaderText = "Active"
-        col.Width = dgPatientMedicationSummary.Width * 0.3
-        cs.GridColumnStyles.Add(col)
+            col = New DataGridTextBoxColumn()
+            col.MappingName = "DailyQuantity"
+            col.HeaderText = "Quantity"
+            col.Width = dgPatientMedicationSummary.Width * 0.3
+            cs.GridColumnStyles.Add(col)
 
 
-        col = New DataGridTextBoxColumn()
-        col.MappingName = "DailyQuantity"
-        col.HeaderText = "Quantity"
-        col.Width = dgPatientMedicationSummary.Width * 0.3
-        cs.GridColumnStyles.Add(col)
+            col = New DataGridTextBoxColumn()
+            col.MappingName = "StartDate"
+            col.HeaderText = "Start"
+            col.Format = "dd MMM yy"
+            col.Width = dgPatientMedicationSummary.Width * 0.3
+            cs.GridColumnStyles.Add(col)
 
+            dgPatientMedicationSummary.DataSource = dtPatientMedicationSummary
+        Finally
+            adpSQL.Dispose()
+            cmdSQL.Dispose()
 
-        col = New DataGridTextBoxColumn()
-        col.MappingName = "StartDate"
-        col.HeaderText = "Start"
-        col.Format = "dd MMM yy"
-        col.Width = dgPatientMedicationSummary.Width * 0.3
-        cs.GridColumnStyles.Add(col)
-
-        dgPatientMedicationSummary.DataSource = dtPatientMedicationSummary
-
-        adpSQL.Dispose()
-        cmdSQL.Dispose()
-
-        cntSQL.Close()
+            cntSQL.Close()
+        End Try
 
     End Sub
 
@@ -129,6 +129,8 @@ Public Class frmPatientMedicationSummary
         Dim currentColumn As Integer
         currentRow = dgPatientMedicationSummary.CurrentCell.RowNumber
         currentColumn = dgPatientMedicationSummary.CurrentCell.ColumnNumber
+        ' An empty list, or its new-row line, has no medication to open.
+        If currentRow >= dtPatientMedicationSummary.Rows.Count Then Exit Sub
         ' Column 0 must stay PatientMedicationID, the first column in both the query and the
         ' style.
         cntPatientMedication = dgPatientMedicationSummary.Item(currentRow, 0)

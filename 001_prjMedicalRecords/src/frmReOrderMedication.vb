@@ -30,109 +30,110 @@ Public Class frmReOrderMedication
 
         connection = New SqlCeConnection(connString)
         connection.Open()
+        Try
+            ' UpdateOrder picks between inserting a new reorder and rewriting the row whose ReorderID
+            ' is cntPatientMedication.
+            If Not UpdateOrder Then
+                sql = "INSERT INTO tblReOrderMedication (PatientID, DoctorID, "
+                sql &= "SurgeryID, PharmacyID, MedicationID, ReOrderDate, " & _
+                       "RefillDate, RefillQty)"
+                sql = sql & "VALUES (" & Val(cmbPatient.SelectedValue) & ", "
+                If cmbDoctor.SelectedValue Is Nothing Then
+                    sql &= "NULL, "
+                Else
+                    sql = sql & Val(cmbDoctor.SelectedValue) & ", "
+                End If
+                If cmbSurgery.SelectedValue Is Nothing Then
+                    sql &= "NULL, "
+                Else
+                    sql = sql & Val(cmbSurgery.SelectedValue) & ", "
+                End If
+                If cmbPharmacy.SelectedValue Is Nothing Then
+                    sql &= "NULL, "
+                Else
+                    sql = sql & Val(cmbPharmacy.SelectedValue) & ", "
+                End If
+                sql = sql & Val(cmbMedication.SelectedValue) & ", "
+                ' A date is stored only if its picker was touched, or on an update the reorder already
+                ' had one. Otherwise NULL is written, on insert and on update alike.
+                If RequestClick = False Then
+                    sql &= "NULL, "
+                Else
+                    sql = sql & strRequestDate & ", "
+                End If
+                If FilledClick = False Then
+                    sql &= "NULL, "
+                Else
+                    sql = sql & strFillDate & ", "
+                End If
+                ' The @RefillQty placeholder and the parameter added below must follow the same
+                ' empty-text test. Otherwise the command carries a placeholder with no value.
+                If txtFillQuantity.Text = "" Then
+                    sql &= "NULL)"
+                Else
+                    sql = sql & "@RefillQty)"
+                End If
 
-        ' UpdateOrder picks between inserting a new reorder and rewriting the row whose ReorderID
-        ' is cntPatientMedication.
-        If Not UpdateOrder Then
-            sql = "INSERT INTO tblReOrderMedication (PatientID, DoctorID, "
-            sql &= "SurgeryID, PharmacyID, MedicationID, ReOrderDate, " & _
-                   "RefillDate, RefillQty)"
-            sql = sql & "VALUES (" & Val(cmbPatient.SelectedValue) & ", "
-            If cmbDoctor.SelectedValue Is Nothing Then
-                sql &= "NULL, "
+                command = New SqlCeCommand(sql, connection)
+                If txtFillQuantity.Text <> "" Then
+                    command.Parameters.AddWithValue("@RefillQty", txtFillQuantity.Text)
+                End If
+                sqlResult = command.ExecuteNonQuery()
             Else
-                sql = sql & Val(cmbDoctor.SelectedValue) & ", "
+                sql = "UPDATE tblReOrderMedication "
+                sql = sql & "SET PatientID = " & Val(cmbPatient.SelectedValue) & ", "
+                sql &= "DoctorID = "
+                If cmbDoctor.SelectedValue Is Nothing Then
+                    sql &= "NULL, "
+                Else
+                    sql = sql & Val(cmbDoctor.SelectedValue) & ", "
+                End If
+                sql &= "SurgeryID = "
+                If cmbSurgery.SelectedValue Is Nothing Then
+                    sql &= "NULL, "
+                Else
+                    sql = sql & Val(cmbSurgery.SelectedValue) & ", "
+                End If
+                sql &= "PharmacyID = "
+                If cmbPharmacy.SelectedValue Is Nothing Then
+                    sql &= "NULL, "
+                Else
+                    sql = sql & Val(cmbPharmacy.SelectedValue) & ", "
+                End If
+                sql = sql & "MedicationID = " & Val(cmbMedication.SelectedValue) & ", "
+                sql &= "ReOrderDate = "
+                ' The update rewrites every column. Load shows the stored dates and quantity, so
+                ' only a date that was never set stays NULL.
+                If RequestClick = False Then
+                    sql &= "NULL, "
+                Else
+                    sql = sql & strRequestDate & ", "
+                End If
+                sql &= "RefillDate = "
+                If FilledClick = False Then
+                    sql &= "NULL, "
+                Else
+                    sql = sql & strFillDate & ", "
+                End If
+                sql &= "RefillQty = "
+                If txtFillQuantity.Text = "" Then
+                    sql &= "NULL "
+                Else
+                    sql = sql & "@RefillQty "
+                End If
+                sql = sql & "WHERE (tblReOrderMedication.ReorderID = " & cntPatientMedication & ")"
+                command = New SqlCeCommand(sql, connection)
+                If txtFillQuantity.Text <> "" Then
+                    command.Parameters.AddWithValue("@RefillQty", txtFillQuantity.Text)
+                End If
+                sqlResult = command.ExecuteNonQuery()
+                ' sqlResult is the row count from ExecuteNonQuery, so 0 means no row had that
+                ' ReorderID.
+                MessageBox.Show(sqlResult & " record updated")
             End If
-            If cmbSurgery.SelectedValue Is Nothing Then
-                sql &= "NULL, "
-            Else
-                sql = sql & Val(cmbSurgery.SelectedValue) & ", "
-            End If
-            If cmbPharmacy.SelectedValue Is Nothing Then
-                sql &= "NULL, "
-            Else
-                sql = sql & Val(cmbPharmacy.SelectedValue) & ", "
-            End If
-            sql = sql & Val(cmbMedication.SelectedValue) & ", "
-            ' A date is stored only if its picker was touched. Otherwise NULL is written, on
-            ' insert and on update alike.
-            If RequestClick = False Then
-                sql &= "NULL, "
-            Else
-                sql = sql & strRequestDate & ", "
-            End If
-            If FilledClick = False Then
-                sql &= "NULL, "
-            Else
-                sql = sql & strFillDate & ", "
-            End If
-            ' The @RefillQty placeholder and the parameter added below must follow the same
-            ' empty-text test. Otherwise the command carries a placeholder with no value.
-            If txtFillQuantity.Text = "" Then
-                sql &= "NULL)"
-            Else
-                sql = sql & "@RefillQty)"
-            End If
-
-            command = New SqlCeCommand(sql, connection)
-            If txtFillQuantity.Text <> "" Then
-                command.Parameters.AddWithValue("@RefillQty", txtFillQuantity.Text)
-            End If
-            sqlResult = command.ExecuteNonQuery()
-        Else
-            sql = "UPDATE tblReOrderMedication "
-            sql = sql & "SET PatientID = " & cmbPatient.SelectedValue & ", "
-            sql &= "DoctorID = "
-            If cmbDoctor.SelectedValue Is Nothing Then
-                sql &= "NULL, "
-            Else
-                sql = sql & Val(cmbDoctor.SelectedValue) & ", "
-            End If
-            sql &= "SurgeryID = "
-            If cmbSurgery.SelectedValue Is Nothing Then
-                sql &= "NULL, "
-            Else
-                sql = sql & Val(cmbSurgery.SelectedValue) & ", "
-            End If
-            sql &= "PharmacyID = "
-            If cmbPharmacy.SelectedValue Is Nothing Then
-                sql &= "NULL, "
-            Else
-                sql = sql & Val(cmbPharmacy.SelectedValue) & ", "
-            End If
-            sql = sql & "MedicationID = " & cmbMedication.SelectedValue & ", "
-            sql &= "ReOrderDate = "
-            ' The update rewrites every column. An untouched date picker overwrites any stored
-            ' date with NULL.
-            If RequestClick = False Then
-                sql &= "NULL, "
-            Else
-                sql = sql & strRequestDate & ", "
-            End If
-            sql &= "RefillDate = "
-            If FilledClick = False Then
-                sql &= "NULL, "
-            Else
-                sql = sql & strFillDate & ", "
-            End If
-            sql &= "RefillQty = "
-            If txtFillQuantity.Text = "" Then
-                sql &= "NULL "
-            Else
-                sql = sql & "@RefillQty "
-            End If
-            sql = sql & "WHERE (tblReOrderMedication.ReorderID = " & cntPatientMedication & ")"
-            command = New SqlCeCommand(sql, connection)
-            If txtFillQuantity.Text <> "" Then
-                command.Parameters.AddWithValue("@RefillQty", txtFillQuantity.Text)
-            End If
-            sqlResult = command.ExecuteNonQuery()
-            ' sqlResult is the row count from ExecuteNonQuery, so 0 means no row had that
-            ' ReorderID.
-            MessageBox.Show(sqlResult & " record updated")
-        End If
-
-        connection.Close()
+        Finally
+            connection.Close()
+        End Try
         ' These flags outlive this form, so they are cleared before closing to let the next
         ' opening start clean.
         PatientKnown = False
@@ -182,22 +183,37 @@ Public Class frmReOrderMedication
                 sql &= " tblReOrderMedication.SurgeryID,"
                 sql &= " tblReOrderMedication.PharmacyID,"
                 sql &= " tblReOrderMedication.DoctorID,"
-                sql &= " tblReOrderMedication.ReorderID"
+                sql &= " tblReOrderMedication.ReorderID,"
+                sql &= " tblReOrderMedication.ReOrderDate,"
+                sql &= " tblReOrderMedication.RefillDate,"
+                sql &= " tblReOrderMedication.RefillQty"
                 sql &= " FROM tblReOrderMedication"
                 sql = sql & " WHERE (tblReOrderMedication.ReorderID = " & cntPatientMedication & ")"
                 command = New SqlCeCommand(sql, connection)
                 adapter.SelectCommand = command
                 dtReorderDetail.Clear()
                 adapter.Fill(dtReorderDetail)
+                connection.Close()
         
                 ' The item indexes follow the SELECT column order: 0 MedicationID, 1 PatientID, 2
-                ' SurgeryID, 3 PharmacyID, 4 DoctorID. Reordering the SELECT means changing these.
+                ' SurgeryID, 3 PharmacyID, 4 DoctorID, 6 ReOrderDate, 7 RefillDate, 8 RefillQty.
+                ' Reordering the SELECT means changing these.
                 ' Rows(0) throws if no row matched.
                 cmbPatient.SelectedValue = dtReorderDetail.Rows(0).Item(1)
                 cmbDoctor.SelectedValue = dtReorderDetail.Rows(0).Item(4)
                 cmbPharmacy.SelectedValue = dtReorderDetail.Rows(0).Item(3)
                 cmbMedication.SelectedValue = dtReorderDetail.Rows(0).Item(0)
                 cmbSurgery.SelectedValue = dtReorderDetail.Rows(0).Item(2)
+                ' A stored date counts as set, so an untouched picker writes it back.
+                If Not IsDBNull(dtReorderDetail.Rows(0).Item(6)) Then
+                    dtpRequest.Value = dtReorderDetail.Rows(0).Item(6)
+                    RequestClick = True
+                End If
+                If Not IsDBNull(dtReorderDetail.Rows(0).Item(7)) Then
+                    dtpFilled.Value = dtReorderDetail.Rows(0).Item(7)
+                    FilledClick = True
+                End If
+                txtFillQuantity.Text = dtReorderDetail.Rows(0).Item(8).ToString()
             Else
                 MessageBox.Show("There is no logical route to here!!!")
             End If

@@ -104,60 +104,61 @@ Public Class frmSummaryPatient
         connection = "Persist Security Info=False; Data Source=" & strStartUp & "\MedicalRecords.sdf"
         cn = New SqlServerCe.SqlCeConnection(connection)
         cn.Open()
+        Try
+            tsPatientDoctor = New DataGridTableStyle
+            tbcPatientDoctor = New DataGridTextBoxColumn
+            Dim strSQL As String = "SELECT tblMedication.MedicationTitle, tblMedication.MedicationStrength " & _
+                "FROM tblPatient INNER JOIN (tblMedication INNER JOIN tblPatientMedication " & _
+                "ON tblMedication.MedicationID=tblPatientMedication.MedicationID) ON " & _
+                "tblPatient.PatientID=tblPatientMedication.PatientID " & _
+                "WHERE tblPatientMedication.PatientID = @PatientID"
 
-        tsPatientDoctor = New DataGridTableStyle
-        tbcPatientDoctor = New DataGridTextBoxColumn
-        Dim strSQL As String = "SELECT tblMedication.MedicationTitle, tblMedication.MedicationStrength " & _
-            "FROM tblPatient INNER JOIN (tblMedication INNER JOIN tblPatientMedication " & _
-            "ON tblMedication.MedicationID=tblPatientMedication.MedicationID) ON " & _
-            "tblPatient.PatientID=tblPatientMedication.PatientID " & _
-            "WHERE tblPatientMedication.PatientID = @PatientID"
+            command = New SqlServerCe.SqlCeCommand(strSQL, cn)
+            command.Parameters.AddWithValue("@PatientID", cntPatient)
+            adapter.SelectCommand = command
+            adapter.Fill(dt)
+            ' The grid takes three quarters of the width and the lower half of the usable height. For
+            ' example, a width of 240 gives a grid 180 wide.
+            dgPatientMedication.Width = ((3 * ScreenWidth) / 4)
+            dgPatientMedication.Height = UseableScreen / 2
+            dgPatientMedication.Top = UseableScreen / 2
+            dgPatientMedication.Left = 0
 
-        command = New SqlServerCe.SqlCeCommand(strSQL, cn)
-        command.Parameters.AddWithValue("@PatientID", cntPatient)
-        adapter.SelectCommand = command
-        adapter.Fill(dt)
-        ' The grid takes three quarters of the width and the lower half of the usable height. For
-        ' example, a width of 240 gives a grid 180 wide.
-        dgPatientMedication.Width = ((3 * ScreenWidth) / 4)
-        dgPatientMedication.Height = UseableScreen / 2
-        dgPatientMedication.Top = UseableScreen / 2
-        dgPatientMedication.Left = 0
+            ' An empty mapping name matches the unnamed DataTable filled below, so the column styles
+            ' apply to it.
+            tsPatientDoctor.MappingName = ""
 
-        ' An empty mapping name matches the unnamed DataTable filled below, so the column styles
-        ' apply to it.
-        tsPatientDoctor.MappingName = ""
+            If dgPatientMedication.TableStyles.Count = 0 Then dgPatientMedication.TableStyles.Add(tsPatientDoctor)
 
-        If dgPatientMedication.TableStyles.Count = 0 Then dgPatientMedication.TableStyles.Add(tsPatientDoctor)
+            tbcPatientDoctor.MappingName = "MedicationTitle"
+            tbcPatientDoctor.HeaderText = "Medication Name"
+            ' 0.6 and 0.3 of the grid width, so 108 and 54 for a 180-wide grid.
+            tbcPatientDoctor.Width = dgPatientMedication.Width * 0.6
+            ' add the column to the grid  
+            tsPatientDoctor.GridColumnStyles.Add(tbcPatientDoctor)
 
-        tbcPatientDoctor.MappingName = "MedicationTitle"
-        tbcPatientDoctor.HeaderText = "Medication Name"
-        ' 0.6 and 0.3 of the grid width, so 108 and 54 for a 180-wide grid.
-        tbcPatientDoctor.Width = dgPatientMedication.Width * 0.6
-        ' add the column to the grid  
-        tsPatientDoctor.GridColumnStyles.Add(tbcPatientDoctor)
-
-        tbcPatientDoctor = New DataGridTextBoxColumn
-        tbcPatientDoctor.MappingName = "MedicationStrength"
-        tbcPatientDoctor.HeaderText = "Strength"
-        tbcPatientDoctor.Width = dgPatientMedication.Width * 0.3
-        ' add the column to the grid   
-        tsPatientDoctor.GridColumnStyles.Add(tbcPatientDoctor)
-
-
-        dgPatientMedication.DataSource = dt
+            tbcPatientDoctor = New DataGridTextBoxColumn
+            tbcPatientDoctor.MappingName = "MedicationStrength"
+            tbcPatientDoctor.HeaderText = "Strength"
+            tbcPatientDoctor.Width = dgPatientMedication.Width * 0.3
+            ' add the column to the grid   
+            tsPatientDoctor.GridColumnStyles.Add(tbcPatientDoctor)
 
 
-        ' The icon sits in the rightmost fifth. This icon is one icnSize above UseableScreen, and
-        ' the doctor icon is two, so they stack.
-        pbxMedication.Width = ScreenWidth / 5
-        pbxMedication.Left = ScreenWidth * 4 / 5
-        pbxMedication.Top = UseableScreen - icnSize
+            dgPatientMedication.DataSource = dt
 
-        adapter.Dispose()
-        command.Dispose()
 
-        cn.Close()
+            ' The icon sits in the rightmost fifth. This icon is one icnSize above UseableScreen, and
+            ' the doctor icon is two, so they stack.
+            pbxMedication.Width = ScreenWidth / 5
+            pbxMedication.Left = ScreenWidth * 4 / 5
+            pbxMedication.Top = UseableScreen - icnSize
+        Finally
+            adapter.Dispose()
+            command.Dispose()
+
+            cn.Close()
+        End Try
     End Sub
     Public Sub LoadPatientDoctor()
         dgPatientDoctor.Visible = False
@@ -179,54 +180,56 @@ Public Class frmSummaryPatient
         connection = "Persist Security Info=False; Data Source=" & strStartUp & "\MedicalRecords.sdf"
         cn = New SqlServerCe.SqlCeConnection(connection)
         cn.Open()
+        Try
+            tsPatientDoctor = New DataGridTableStyle
+            tbcPatientDoctor = New DataGridTextBoxColumn
+            Dim strSQL As String = "SELECT tblDoctor.DoctorName, tblDoctorPatient.AppointmentDate, tblDoctorPatient.AppointmentTime " & _
+                "FROM tblDoctor INNER JOIN tblDoctorPatient ON tblDoctor.DoctorID = tblDoctorPatient.DoctorID " & _
+                "WHERE tblDoctorPatient.PatientID = @PatientID"
+            cn.Close()
+            cn = New SqlServerCe.SqlCeConnection(connection)
+            cn.Open()
 
-        tsPatientDoctor = New DataGridTableStyle
-        tbcPatientDoctor = New DataGridTextBoxColumn
-        Dim strSQL As String = "SELECT tblDoctor.DoctorName, tblDoctorPatient.AppointmentDate, tblDoctorPatient.AppointmentTime " & _
-            "FROM tblDoctor INNER JOIN tblDoctorPatient ON tblDoctor.DoctorID = tblDoctorPatient.DoctorID " & _
-            "WHERE tblDoctorPatient.PatientID = @PatientID"
-        cn = New SqlServerCe.SqlCeConnection(connection)
-        cn.Open()
+            command = New SqlServerCe.SqlCeCommand(strSQL, cn)
+            command.Parameters.AddWithValue("@PatientID", cntPatient)
+            adapter.SelectCommand = command
+            adapter.Fill(dt)
 
-        command = New SqlServerCe.SqlCeCommand(strSQL, cn)
-        command.Parameters.AddWithValue("@PatientID", cntPatient)
-        adapter.SelectCommand = command
-        adapter.Fill(dt)
+            dgPatientDoctor.Width = ((3 * ScreenWidth) / 4)
+            dgPatientDoctor.Height = UseableScreen / 2
+            dgPatientDoctor.Top = UseableScreen / 2
+            dgPatientDoctor.Left = 0
 
-        dgPatientDoctor.Width = ((3 * ScreenWidth) / 4)
-        dgPatientDoctor.Height = UseableScreen / 2
-        dgPatientDoctor.Top = UseableScreen / 2
-        dgPatientDoctor.Left = 0
+            tsPatientDoctor.MappingName = ""
 
-        tsPatientDoctor.MappingName = ""
+            If dgPatientDoctor.TableStyles.Count = 0 Then dgPatientDoctor.TableStyles.Add(tsPatientDoctor)
 
-        If dgPatientDoctor.TableStyles.Count = 0 Then dgPatientDoctor.TableStyles.Add(tsPatientDoctor)
+            tbcPatientDoctor = New DataGridTextBoxColumn
+            tbcPatientDoctor.MappingName = "DoctorName"
+            tbcPatientDoctor.HeaderText = "Doctor"
+            tbcPatientDoctor.Width = dgPatientDoctor.Width * 0.6
+            ' add the column to the grid  
+            tsPatientDoctor.GridColumnStyles.Add(tbcPatientDoctor)
 
-        tbcPatientDoctor = New DataGridTextBoxColumn
-        tbcPatientDoctor.MappingName = "DoctorName"
-        tbcPatientDoctor.HeaderText = "Doctor"
-        tbcPatientDoctor.Width = dgPatientDoctor.Width * 0.6
-        ' add the column to the grid  
-        tsPatientDoctor.GridColumnStyles.Add(tbcPatientDoctor)
+            tbcPatientDoctor = New DataGridTextBoxColumn
+            tbcPatientDoctor.MappingName = "AppointmentDate"
+            tbcPatientDoctor.HeaderText = "Date"
+            ' Same "dd MMM yy" format as the DoB picker. AppointmentTime is fetched but has no column
+            ' style, so the grid does not show it.
+            tbcPatientDoctor.Format = "dd MMM yy"
+            tbcPatientDoctor.Width = dgPatientDoctor.Width * 0.3
 
-        tbcPatientDoctor = New DataGridTextBoxColumn
-        tbcPatientDoctor.MappingName = "AppointmentDate"
-        tbcPatientDoctor.HeaderText = "Date"
-        ' Same "dd MMM yy" format as the DoB picker. AppointmentTime is fetched but has no column
-        ' style, so the grid does not show it.
-        tbcPatientDoctor.Format = "dd MMM yy"
-        tbcPatientDoctor.Width = dgPatientDoctor.Width * 0.3
-
-        ' add the column to the grid   
-        tsPatientDoctor.GridColumnStyles.Add(tbcPatientDoctor)
+            ' add the column to the grid   
+            tsPatientDoctor.GridColumnStyles.Add(tbcPatientDoctor)
 
 
-        dgPatientDoctor.DataSource = dt
+            dgPatientDoctor.DataSource = dt
+        Finally
+            adapter.Dispose()
+            command.Dispose()
 
-        adapter.Dispose()
-        command.Dispose()
-
-        cn.Close()
+            cn.Close()
+        End Try
 
         pbxDoctor.Width = ScreenWidth / 5
         pbxDoctor.Left = ScreenWidth * 4 / 5
