@@ -21,19 +21,13 @@ Public Class PatientMedicationTests
         Dim messages As New List(Of String)
         Run(Sub()
                 Dim main As frmMain = MainWindowWithRecords()
-                OpenPatient(main, 1, Sub(summary)
-                                         WhenShown(Of frmAddPatientMedication)(Sub(frm)
-                                                                                   WhenMessage(messages)
-                                                                                   Choose(frm, "Close")
-                                                                                   Choose(frm, "Cancel")
-                                                                               End Sub)
-                                         Choose(summary, "Patient", "Add Medication")
-                                     End Sub)
+                CloseWithNothingChosen(Of frmAddPatientMedication)(main, 1, "Add Medication", messages)
                 AddMedication(main, 1, 3)
             End Sub)
         Assert.Equal({"Choose a patient and a medicine"}, messages)
-        Assert.Equal(1, Query("SELECT * FROM tblPatientMedication").Rows.Count)
-        Dim row As DataRow = Query("SELECT PatientID, MedicationID, Active, InitialStock, DailyQuantity, StartDate FROM tblPatientMedication").Rows(0)
+        Dim rows As DataRowCollection = Query("SELECT PatientID, MedicationID, Active, InitialStock, DailyQuantity, StartDate FROM tblPatientMedication").Rows
+        Assert.Equal(1, rows.Count)
+        Dim row As DataRow = rows(0)
         Assert.Equal({2, 3, True, 28, 2, #4/1/2027#}, row.ItemArray)
     End Sub
 

@@ -96,6 +96,19 @@ Public Module Ui
         Choose(main, "View")
     End Sub
 
+    ' Opens the patient's add form of type T from the summary's Patient menu, presses Close with
+    ' nothing chosen, and cancels once the message is answered.
+    Public Sub CloseWithNothingChosen(Of T As Form)(ByVal main As frmMain, ByVal row As Integer, ByVal menu As String, ByVal messages As List(Of String))
+        OpenPatient(main, row, Sub(summary)
+                                   WhenShown(Of T)(Sub(frm)
+                                                       WhenMessage(messages)
+                                                       Choose(frm, "Close")
+                                                       Choose(frm, "Cancel")
+                                                   End Sub)
+                                   Choose(summary, "Patient", menu)
+                               End Sub)
+    End Sub
+
     ' Answers the next message box: its text goes to the list, and the box is closed.
     Public Sub WhenMessage(ByVal messages As List(Of String))
         WhenShown(Of Form)(Sub(frm)
