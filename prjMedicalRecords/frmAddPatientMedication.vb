@@ -6,7 +6,7 @@ Public Class frmAddPatientMedication
 
 
     Private Sub mnuClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClose.Click
-        Dim sqlString As String
+        Dim strConnection As String
         Dim strSQL As String
         Dim dbConn As New SqlCeConnection
         Dim sqlComm As New SqlCeCommand
@@ -24,9 +24,9 @@ Public Class frmAddPatientMedication
             MessageBox.Show("Choose a patient and a medicine")
             Exit Sub
         End If
-        sqlString = "Persist Security Info=False; Data Source=" & strStartUp & "\MedicalRecords.sdf"
+        strConnection = "Persist Security Info=False; Data Source=" & strStartUp & "\MedicalRecords.sdf"
         'open the connection
-        dbConn = New SqlCeConnection(sqlString)
+        dbConn = New SqlCeConnection(strConnection)
         dbConn.Open()
         Try
             'insert the new patient medication

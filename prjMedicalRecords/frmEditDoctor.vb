@@ -20,12 +20,12 @@ Public Class frmEditDoctor
         Return defaultInstance
     End Function
 
-    Private Sub tblDoctorEditViewDialog_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmEditDoctor_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' Pushes the pending edit into the current row before the form closes.
         Me.TblDoctorBindingSource.EndEdit()
     End Sub
 
-    Private Sub tblDoctorEditViewDialog_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEditDoctor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
     Private Sub mnuClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuClose.Click

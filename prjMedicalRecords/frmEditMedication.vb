@@ -19,7 +19,7 @@ Public Class frmEditMedication
         Cursor.Current = Cursors.Default
         Return defaultInstance
     End Function
-    Private Sub tblMedicationEditViewDialog_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmEditMedication_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' Commits the pending edit to the current row before the form closes.
         Me.TblMedicationBindingSource.EndEdit()
     End Sub

@@ -23,7 +23,7 @@ Public Class frmEditPharmacy
     Return defaultInstance
   End Function
 
-  Private Sub tblPharmacyEditViewDialog_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+  Private Sub frmEditPharmacy_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
     ' Commits the pending edit to the current row so the last changed box is not left in edit
     ' state.
     TblPharmacyBindingSource.EndEdit()

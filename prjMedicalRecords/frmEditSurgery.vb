@@ -3,7 +3,7 @@ Public Class frmEditSurgery
     Private Shared defaultInstance As frmEditSurgery
 
     'ClosingHandler to save changes if tblSurgery_betedViewDialog form is closed  
-    Private Sub tblSurgeryEditViewDialog_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmEditSurgery_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' Pending text box edits are pushed into the bound row on every close, including through
         ' mnuClose. No database write happens here.
         Me.TblSurgeryBindingSource.EndEdit()

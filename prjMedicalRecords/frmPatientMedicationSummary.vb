@@ -33,7 +33,7 @@ Public Class frmPatientMedicationSummary
         cntSQL = New SqlCeConnection(strConnection)
         cntSQL.Open()
         Try
-            Dim cs As New DataGridTableStyle
+            Dim ts As New DataGridTableStyle
             Dim col As New DataGridTextBoxColumn
 
             strSQL = "SELECT tblPatientMedication.PatientMedicationID, tblMedication.MedicationTitle, tblMedication.MedicationStrength, tblPatientMedication.Active, tblPatientMedication.DailyQuantity, tblPatientMedication.StartDate "
@@ -52,13 +52,13 @@ Public Class frmPatientMedicationSummary
 
             ' The style only takes effect while MappingName matches the bound table's TableName, and
             ' this table is never given a name.
-            cs.MappingName = ""
-            If dgPatientMedicationSummary.TableStyles.Count = 0 Then dgPatientMedicationSummary.TableStyles.Add(cs)
+            ts.MappingName = ""
+            If dgPatientMedicationSummary.TableStyles.Count = 0 Then dgPatientMedicationSummary.TableStyles.Add(ts)
             col = New DataGridTextBoxColumn()
             col.MappingName = "PatientMedicationID"
             col.HeaderText = "ID"
             col.Width = 10
-            cs.GridColumnStyles.Add(col)
+            ts.GridColumnStyles.Add(col)
 
             col = New DataGridTextBoxColumn()
             col.MappingName = "MedicationTitle"
@@ -66,27 +66,27 @@ Public Class frmPatientMedicationSummary
             ' Widths total 1.8 times the grid width (for 240: 144 + 4 × 72 = 432 pixels), so the grid
             ' scrolls sideways.
             col.Width = dgPatientMedicationSummary.Width * 0.6
-            cs.GridColumnStyles.Add(col)
+            ts.GridColumnStyles.Add(col)
 
             col = New DataGridTextBoxColumn()
             col.MappingName = "MedicationStrength"
             col.HeaderText = "Strength"
             col.Width = dgPatientMedicationSummary.Width * 0.3
-            cs.GridColumnStyles.Add(col)
+            ts.GridColumnStyles.Add(col)
 
 
             col = New DataGridTextBoxColumn()
             col.MappingName = "Active"
             col.HeaderText = "Active"
             col.Width = dgPatientMedicationSummary.Width * 0.3
-            cs.GridColumnStyles.Add(col)
+            ts.GridColumnStyles.Add(col)
 
 
             col = New DataGridTextBoxColumn()
             col.MappingName = "DailyQuantity"
             col.HeaderText = "Quantity"
             col.Width = dgPatientMedicationSummary.Width * 0.3
-            cs.GridColumnStyles.Add(col)
+            ts.GridColumnStyles.Add(col)
 
 
             col = New DataGridTextBoxColumn()
@@ -94,7 +94,7 @@ Public Class frmPatientMedicationSummary
             col.HeaderText = "Start"
             col.Format = "dd MMM yy"
             col.Width = dgPatientMedicationSummary.Width * 0.3
-            cs.GridColumnStyles.Add(col)
+            ts.GridColumnStyles.Add(col)
 
             dgPatientMedicationSummary.DataSource = dtPatientMedicationSummary
         Finally

@@ -94,8 +94,8 @@ Public Class frmSummaryPatient
         Dim cn As SqlServerCe.SqlCeConnection
         Dim connection As String
         Dim dt As New DataTable
-        Dim tsPatientDoctor As DataGridTableStyle
-        Dim tbcPatientDoctor As DataGridTextBoxColumn
+        Dim tsPatientMedication As DataGridTableStyle
+        Dim tbcPatientMedication As DataGridTextBoxColumn
 
         'Create the SQL connection. 
         cn = New SqlServerCe.SqlCeConnection
@@ -105,8 +105,8 @@ Public Class frmSummaryPatient
         cn = New SqlServerCe.SqlCeConnection(connection)
         cn.Open()
         Try
-            tsPatientDoctor = New DataGridTableStyle
-            tbcPatientDoctor = New DataGridTextBoxColumn
+            tsPatientMedication = New DataGridTableStyle
+            tbcPatientMedication = New DataGridTextBoxColumn
             Dim strSQL As String = "SELECT tblMedication.MedicationTitle, tblMedication.MedicationStrength " & _
                 "FROM tblPatient INNER JOIN (tblMedication INNER JOIN tblPatientMedication " & _
                 "ON tblMedication.MedicationID=tblPatientMedication.MedicationID) ON " & _
@@ -126,23 +126,23 @@ Public Class frmSummaryPatient
 
             ' An empty mapping name matches the unnamed DataTable filled below, so the column styles
             ' apply to it.
-            tsPatientDoctor.MappingName = ""
+            tsPatientMedication.MappingName = ""
 
-            If dgPatientMedication.TableStyles.Count = 0 Then dgPatientMedication.TableStyles.Add(tsPatientDoctor)
+            If dgPatientMedication.TableStyles.Count = 0 Then dgPatientMedication.TableStyles.Add(tsPatientMedication)
 
-            tbcPatientDoctor.MappingName = "MedicationTitle"
-            tbcPatientDoctor.HeaderText = "Medication Name"
+            tbcPatientMedication.MappingName = "MedicationTitle"
+            tbcPatientMedication.HeaderText = "Medication Name"
             ' 0.6 and 0.3 of the grid width, so 108 and 54 for a 180-wide grid.
-            tbcPatientDoctor.Width = dgPatientMedication.Width * 0.6
+            tbcPatientMedication.Width = dgPatientMedication.Width * 0.6
             ' add the column to the grid  
-            tsPatientDoctor.GridColumnStyles.Add(tbcPatientDoctor)
+            tsPatientMedication.GridColumnStyles.Add(tbcPatientMedication)
 
-            tbcPatientDoctor = New DataGridTextBoxColumn
-            tbcPatientDoctor.MappingName = "MedicationStrength"
-            tbcPatientDoctor.HeaderText = "Strength"
-            tbcPatientDoctor.Width = dgPatientMedication.Width * 0.3
+            tbcPatientMedication = New DataGridTextBoxColumn
+            tbcPatientMedication.MappingName = "MedicationStrength"
+            tbcPatientMedication.HeaderText = "Strength"
+            tbcPatientMedication.Width = dgPatientMedication.Width * 0.3
             ' add the column to the grid   
-            tsPatientDoctor.GridColumnStyles.Add(tbcPatientDoctor)
+            tsPatientMedication.GridColumnStyles.Add(tbcPatientMedication)
 
 
             dgPatientMedication.DataSource = dt
@@ -242,7 +242,7 @@ Public Class frmSummaryPatient
     ''' Both grids share the lower half, so showing one hides the other. This toggle shows the last
     ''' loaded data without reloading.
     ''' </summary>
-    Private Sub pbxDataGrid_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbxMedication.Click
+    Private Sub pbxMedication_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbxMedication.Click
         If dgPatientMedication.Visible Then
             dgPatientMedication.Visible = False
         Else

@@ -64,7 +64,7 @@ Public Class frmSummaryPharmacy
 
     End Function
 
-    Private Sub EditMenuItemMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEdit.Click
+    Private Sub mnuEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEdit.Click
         Dim editForm As frmEditPharmacy
 
         ' Get the edit form
