@@ -82,9 +82,6 @@ Public Class frmEditAppointment
         sql += " FROM tblDoctorPatient"
         sql += " WHERE tblDoctorPatient.DoctorPatientID = @DoctorPatientID"
 
-        connection.Close()
-        connection = New SqlCeConnection(connString)
-        connection.Open()
         command = New SqlCeCommand(sql, connection)
         command.Parameters.AddWithValue("@DoctorPatientID", cntAppointment)
         adapter.SelectCommand = command

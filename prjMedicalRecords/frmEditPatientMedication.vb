@@ -85,9 +85,6 @@ Public Class frmEditPatientMedication
         sql = sql & " FROM tblPatientMedication"
         sql = sql & " WHERE tblPatientMedication.PatientMedicationID = @PatientMedicationID"
 
-        connection.Close()
-        connection = New SqlCeConnection(connString)
-        connection.Open()
         command = New SqlCeCommand(sql, connection)
         command.Parameters.AddWithValue("@PatientMedicationID", cntPatientMedication)
         adapter.SelectCommand = command

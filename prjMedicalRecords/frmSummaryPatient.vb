@@ -186,9 +186,6 @@ Public Class frmSummaryPatient
             Dim strSQL As String = "SELECT tblDoctor.DoctorName, tblDoctorPatient.AppointmentDate, tblDoctorPatient.AppointmentTime " & _
                 "FROM tblDoctor INNER JOIN tblDoctorPatient ON tblDoctor.DoctorID = tblDoctorPatient.DoctorID " & _
                 "WHERE tblDoctorPatient.PatientID = @PatientID"
-            cn.Close()
-            cn = New SqlServerCe.SqlCeConnection(connection)
-            cn.Open()
 
             command = New SqlServerCe.SqlCeCommand(strSQL, cn)
             command.Parameters.AddWithValue("@PatientID", cntPatient)
