@@ -6,14 +6,14 @@ Public Class frmReOrderSummary
     End Sub
 
     Private Sub frmReOrderSummary_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Fill adds rows to the table, so it is cleared first or earlier rows would show twice.
-        dtReOrderSummary.Clear()
         PatientKnown = True
         lblPatient.Text = strPatient
         LoadReOrderSummary()
         sipChange(sender, e)
     End Sub
     Sub LoadReOrderSummary()
+        ' Fill adds rows to the table, so it is cleared first or earlier rows would show twice.
+        dtReOrderSummary.Clear()
         ' Without row headers the full width goes to the columns.
         dgReOrderSummary.RowHeadersVisible = False
 
@@ -160,7 +160,6 @@ Public Class frmReOrderSummary
         frmReOrderMedication.ShowDialog()
         UpdateOrder = False
 
-        dtReOrderSummary.Clear()
         LoadReOrderSummary()
 
         Me.Close()
