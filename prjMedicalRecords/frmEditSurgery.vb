@@ -2,7 +2,7 @@ Imports System.Windows.Forms.Form
 Public Class frmEditSurgery
     Private Shared defaultInstance As frmEditSurgery
 
-    'ClosingHandler to save changes if tblSurgery_betedViewDialog form is closed  
+    'ClosingHandler to save changes if the form is closed
     Private Sub frmEditSurgery_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' Pending text box edits are pushed into the bound row on every close, including through
         ' mnuClose. No database write happens here.
