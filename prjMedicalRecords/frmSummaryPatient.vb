@@ -54,7 +54,9 @@ Public Class frmSummaryPatient
         Dim frm As frmEditPatient
         frm = frmEditPatient.Instance(Me.TblPatientBindingSource)
         frm.ShowDialog()
-
+        ' The summary's date picker takes the edited date, so closing the summary does not write
+        ' its old value back.
+        dtpPatientDoB.DataBindings("Value").ReadValue()
 
         ' The summary closes once the edit dialog returns, whatever the dialog's result.
         Me.Close()

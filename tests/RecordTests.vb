@@ -90,13 +90,14 @@ Public Class RecordTests
                                             End Sub)
                 Choose(main, "Add")
                 ' The reused edit form, scrolled down on its first open, opens at the top again.
-                main.lstPatient.SelectedIndex = 0
+                main.lstPatient.SelectedIndex = 1
                 For open As Integer = 1 To 2
                     WhenShown(Of frmSummaryPatient)(Sub(frm) Choose(frm, "Patient", "Edit Details"))
                     WhenShown(Of frmEditPatient)(Sub(frm)
                                                      heights.Add(frm.Panel1.AutoScrollPosition.Y)
                                                      frm.PatientMobileNoTextBox.Focus()
                                                      heights.Add(frm.Panel1.AutoScrollPosition.Y)
+                                                     frm.dtpPatientDoB.Value = New Date(1990, 2, 3)
                                                      Choose(frm, "Close")
                                                  End Sub)
                     Choose(main, "View")
@@ -108,6 +109,8 @@ Public Class RecordTests
         ' The second open starts where the first did, at the first field, not at the mobile number.
         Assert.NotEqual(heights(2), heights(3))
         Assert.Equal(heights(2), heights(4))
+        ' The summary's own date picker, closed after the edit, keeps Bob's edited date.
+        Assert.Equal(New Date(1990, 2, 3), Query("SELECT PatientDoB FROM tblPatient WHERE PatientID = 2").Rows(0)(0))
     End Sub
 
     ' Cancel with a patient listed: the closed form's date picker must not take that patient's date.
