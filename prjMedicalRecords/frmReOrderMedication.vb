@@ -153,6 +153,9 @@ Public Class frmReOrderMedication
 
         RequestClick = False
         FilledClick = False
+        ' Each opening starts at the first field, so the request date picker, focused on an earlier
+        ' opening, does not take the focus back and count as set.
+        Me.ActiveControl = cmbDoctor
 
         If Not UpdateOrder Then
             If PatientKnown Then

@@ -46,10 +46,11 @@ Public Class ReOrderTests
         Assert.Equal({1, 3, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, 1L}, rows(1).ItemArray)
     End Sub
 
-    ' Edits the re-order in the given row of Show Reorders, changing only its doctor: the list and
-    ' the form as shown go to shown, then the count of rows the list holds after the edit.
+    ' Edits the re-order in the given row of Show Reorders, changing only its doctor, and leaves the
+    ' request date picker focused when asked: the list and the form as shown go to shown, then the
+    ' count of rows the list holds after the edit.
     Private Shared Sub EditReOrder(ByVal main As frmMain, ByVal row As Integer, ByVal doctorID As Integer, _
-            ByVal shown As List(Of Object), ByVal messages As List(Of String))
+            ByVal shown As List(Of Object), ByVal messages As List(Of String), Optional ByVal focusRequest As Boolean = False)
         OpenPatient(main, 0, Sub(summary)
                                  WhenShown(Of frmReOrderSummary)(Sub(list)
                                                                      Dim table As DataTable = CType(list.dgReOrderSummary.DataSource, DataTable)
@@ -57,6 +58,7 @@ Public Class ReOrderTests
                                                                      WhenShown(Of frmReOrderMedication)(Sub(frm)
                                                                                                             shown.AddRange({frm.cmbMedication.SelectedValue, frm.cmbDoctor.SelectedValue, frm.cmbPharmacy.SelectedValue, frm.txtFillQuantity.Text})
                                                                                                             frm.cmbDoctor.SelectedValue = doctorID
+                                                                                                            If focusRequest Then frm.dtpRequest.Focus()
                                                                                                             WhenMessage(messages)
                                                                                                             Choose(frm, "Close")
                                                                                                         End Sub)
@@ -69,7 +71,8 @@ Public Class ReOrderTests
     End Sub
 
     ' A tap on the empty list opens nothing. Then a re-order's doctor is edited, another is added,
-    ' and that one is edited: each edit keeps the dates and quantity it does not touch.
+    ' and that one is edited: each edit keeps the dates and quantity it does not touch. The request
+    ' date picker, left focused by the first edit, sets no date for the re-order added or edited next.
     <Fact>
     Public Sub ReOrderIsEditedFromTheList()
         Dim shown As New List(Of Object)
@@ -84,7 +87,7 @@ Public Class ReOrderTests
                                          Choose(summary, "Patient", "Show Reorders")
                                      End Sub)
                 AddReOrder(main, AddressOf ChooseAll)
-                EditReOrder(main, 0, 1, shown, messages)
+                EditReOrder(main, 0, 1, shown, messages, True)
                 AddReOrder(main, Sub(frm)
                                      frm.cmbMedication.SelectedValue = 3
                                      frm.cmbDoctor.SelectedValue = 1
