@@ -122,6 +122,7 @@ Partial Class frmAddAppointment
         '
         Me.cmbDoctor.DataSource = Me.TblDoctorBindingSource
         Me.cmbDoctor.DisplayMember = "DoctorName"
+        Me.cmbDoctor.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbDoctor.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular)
         Me.cmbDoctor.Location = New System.Drawing.Point(70, 45)
         Me.cmbDoctor.Name = "cmbDoctor"
@@ -138,6 +139,7 @@ Partial Class frmAddAppointment
         '
         Me.cmbPatient.DataSource = Me.TblPatientBindingSource
         Me.cmbPatient.DisplayMember = "PatientFirstName"
+        Me.cmbPatient.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbPatient.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular)
         Me.cmbPatient.Location = New System.Drawing.Point(70, 12)
         Me.cmbPatient.Name = "cmbPatient"
@@ -158,6 +160,7 @@ Partial Class frmAddAppointment
         '
         Me.cmbSurgery.DataSource = Me.TblSurgeryBindingSource
         Me.cmbSurgery.DisplayMember = "SurgeryName"
+        Me.cmbSurgery.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbSurgery.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular)
         Me.cmbSurgery.Location = New System.Drawing.Point(70, 78)
         Me.cmbSurgery.Name = "cmbSurgery"

@@ -125,6 +125,7 @@ Partial Class frmEditAppointment
         '
         Me.cmbDoctor.DataSource = Me.TblDoctorBindingSource
         Me.cmbDoctor.DisplayMember = "DoctorName"
+        Me.cmbDoctor.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbDoctor.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular)
         Me.cmbDoctor.Location = New System.Drawing.Point(74, 71)
         Me.cmbDoctor.Name = "cmbDoctor"
@@ -141,6 +142,7 @@ Partial Class frmEditAppointment
         '
         Me.cmbPatient.DataSource = Me.TblPatientBindingSource
         Me.cmbPatient.DisplayMember = "PatientFirstName"
+        Me.cmbPatient.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbPatient.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular)
         Me.cmbPatient.Location = New System.Drawing.Point(74, 38)
         Me.cmbPatient.Name = "cmbPatient"
@@ -161,6 +163,7 @@ Partial Class frmEditAppointment
         '
         Me.cmbSurgery.DataSource = Me.TblSurgeryBindingSource
         Me.cmbSurgery.DisplayMember = "SurgeryName"
+        Me.cmbSurgery.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbSurgery.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular)
         Me.cmbSurgery.Location = New System.Drawing.Point(74, 104)
         Me.cmbSurgery.Name = "cmbSurgery"

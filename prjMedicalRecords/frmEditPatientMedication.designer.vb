@@ -90,6 +90,7 @@ Partial Class frmEditPatientMedication
         '
         Me.cmbMedication.DataSource = Me.TblMedicationBindingSource
         Me.cmbMedication.DisplayMember = "MedicationTitle"
+        Me.cmbMedication.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbMedication.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular)
         Me.cmbMedication.Location = New System.Drawing.Point(93, 49)
         Me.cmbMedication.Name = "cmbMedication"
@@ -106,6 +107,7 @@ Partial Class frmEditPatientMedication
         '
         Me.cmbPatient.DataSource = Me.TblPatientBindingSource
         Me.cmbPatient.DisplayMember = "PatientFirstName"
+        Me.cmbPatient.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbPatient.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular)
         Me.cmbPatient.Location = New System.Drawing.Point(93, 16)
         Me.cmbPatient.Name = "cmbPatient"

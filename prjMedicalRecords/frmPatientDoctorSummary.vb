@@ -167,6 +167,8 @@ Public Class frmPatientDoctorSummary
         ' added. Reordering the column styles would pass a different value to the edit form.
         Dim CurrentRow As Integer = dgPatientDoctorSummary.CurrentCell.RowNumber
         Dim CurrentCol As Integer = dgPatientDoctorSummary.CurrentCell.ColumnNumber
+        ' A tap starts a cell edit; drop it so its box does not stay over the next list.
+        dgPatientDoctorSummary.EndEdit(dgPatientDoctorSummary.TableStyles(0).GridColumnStyles(CurrentCol), CurrentRow, True)
         ' An empty list, or its new-row line, has no appointment to open.
         If CurrentRow >= dtPatientDoctorSummary.Rows.Count Then Exit Sub
         ' Use CurrentRow to get the appointment id of the selected row. 

@@ -129,6 +129,8 @@ Public Class frmPatientMedicationSummary
         Dim currentColumn As Integer
         currentRow = dgPatientMedicationSummary.CurrentCell.RowNumber
         currentColumn = dgPatientMedicationSummary.CurrentCell.ColumnNumber
+        ' A tap starts a cell edit; drop it so its box does not stay over the next list.
+        dgPatientMedicationSummary.EndEdit(dgPatientMedicationSummary.TableStyles(0).GridColumnStyles(currentColumn), currentRow, True)
         ' An empty list, or its new-row line, has no medication to open.
         If currentRow >= dtPatientMedicationSummary.Rows.Count Then Exit Sub
         ' Column 0 must stay PatientMedicationID, the first column in both the query and the

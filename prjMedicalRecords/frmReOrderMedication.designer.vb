@@ -156,6 +156,7 @@ Partial Class frmReOrderMedication
         '
         Me.cmbPatient.DataSource = Me.TblPatientBindingSource
         Me.cmbPatient.DisplayMember = "PatientFirstName"
+        Me.cmbPatient.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbPatient.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular)
         Me.cmbPatient.Location = New System.Drawing.Point(99, 3)
         Me.cmbPatient.Name = "cmbPatient"
@@ -251,6 +252,7 @@ Partial Class frmReOrderMedication
         '
         Me.cmbMedication.DataSource = Me.TblMedicationBindingSource
         Me.cmbMedication.DisplayMember = "MedicationTitle"
+        Me.cmbMedication.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbMedication.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular)
         Me.cmbMedication.Location = New System.Drawing.Point(99, 36)
         Me.cmbMedication.Name = "cmbMedication"
@@ -262,6 +264,7 @@ Partial Class frmReOrderMedication
         '
         Me.cmbSurgery.DataSource = Me.TblSurgeryBindingSource
         Me.cmbSurgery.DisplayMember = "SurgeryName"
+        Me.cmbSurgery.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbSurgery.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular)
         Me.cmbSurgery.Location = New System.Drawing.Point(99, 102)
         Me.cmbSurgery.Name = "cmbSurgery"
@@ -273,6 +276,7 @@ Partial Class frmReOrderMedication
         '
         Me.cmbPharmacy.DataSource = Me.TblPharmacyBindingSource
         Me.cmbPharmacy.DisplayMember = "PharmacyName"
+        Me.cmbPharmacy.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbPharmacy.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular)
         Me.cmbPharmacy.Location = New System.Drawing.Point(99, 171)
         Me.cmbPharmacy.Name = "cmbPharmacy"
@@ -284,6 +288,7 @@ Partial Class frmReOrderMedication
         '
         Me.cmbDoctor.DataSource = Me.TblDoctorBindingSource
         Me.cmbDoctor.DisplayMember = "DoctorName"
+        Me.cmbDoctor.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbDoctor.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular)
         Me.cmbDoctor.Location = New System.Drawing.Point(99, 69)
         Me.cmbDoctor.Name = "cmbDoctor"

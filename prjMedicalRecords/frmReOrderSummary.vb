@@ -148,6 +148,8 @@ Public Class frmReOrderSummary
     Private Sub dgReOrderSummary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgReOrderSummary.Click
         Dim rowSelected As Integer = dgReOrderSummary.CurrentCell.RowNumber
         Dim colSelected As Integer = dgReOrderSummary.CurrentCell.ColumnNumber
+        ' A tap starts a cell edit; drop it so its box does not stay over the next list.
+        dgReOrderSummary.EndEdit(dgReOrderSummary.TableStyles(0).GridColumnStyles(colSelected), rowSelected, True)
         ' An empty list, or its new-row line, has no re-order to open.
         If rowSelected >= dtReOrderSummary.Rows.Count Then Exit Sub
         ' Column 0 is the hidden ReorderID, so reordering the column styles would pass a different

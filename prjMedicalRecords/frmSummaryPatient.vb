@@ -276,6 +276,8 @@ Public Class frmSummaryPatient
     ''' Reloads after the dialog closes so the grid reflects any changes made there.
     ''' </summary>
     Private Sub dgPatientMedication_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgPatientMedication.Click
+        ' A tap starts a cell edit; drop it so its box does not cover the reloaded rows.
+        dgPatientMedication.EndEdit(dgPatientMedication.TableStyles(0).GridColumnStyles(dgPatientMedication.CurrentCell.ColumnNumber), dgPatientMedication.CurrentCell.RowNumber, True)
         AddMedication = True
         frmPatientMedicationSummary.ShowDialog()
         Call LoadPatientMedication()
@@ -298,6 +300,8 @@ Public Class frmSummaryPatient
     ''' Reloads after the dialog closes so the grid reflects any changes made there.
     ''' </summary>
     Private Sub dgPatientDoctor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgPatientDoctor.Click
+        ' A tap starts a cell edit; drop it so its box does not cover the reloaded rows.
+        dgPatientDoctor.EndEdit(dgPatientDoctor.TableStyles(0).GridColumnStyles(dgPatientDoctor.CurrentCell.ColumnNumber), dgPatientDoctor.CurrentCell.RowNumber, True)
         AddAppointment = True
         frmPatientDoctorSummary.ShowDialog()
         Call LoadPatientDoctor()

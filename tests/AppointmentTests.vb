@@ -15,16 +15,17 @@ Public Class AppointmentTests
                                End Sub)
     End Sub
 
-    ' Close with no doctor chosen asks for one and saves nothing; with one it saves the appointment.
+    ' The doctor and surgery open blank. Close with no doctor chosen asks for one and saves nothing;
+    ' with one it saves the appointment.
     <Fact>
     Public Sub AppointmentIsAddedForThePatient()
         Dim messages As New List(Of String)
         Run(Sub()
                 Dim main As frmMain = MainWindowWithRecords()
-                CloseWithNothingChosen(Of frmAddAppointment)(main, 1, "Add Appointment", messages)
+                CloseWithNothingChosen(Of frmAddAppointment)(main, 1, "Add Appointment", messages, Function(frm) {frm.cmbDoctor, frm.cmbSurgery})
                 AddAppointment(main, 1, 2, #3/5/2027 2:30:00 PM#)
             End Sub)
-        Assert.Equal({"Choose a patient and a doctor"}, messages)
+        Assert.Equal({"", "", "Choose a patient and a doctor"}, messages)
         Dim rows As DataRowCollection = Query("SELECT PatientID, DoctorID, SurgeryID, AppointmentDate, AppointmentTime FROM tblDoctorPatient").Rows
         Assert.Equal(1, rows.Count)
         Dim row As DataRow = rows(0)
@@ -48,8 +49,9 @@ Public Class AppointmentTests
         Assert.Equal({2, 1}, counts)
     End Sub
 
-    ' Taps the first appointment of the patient in the given row: what its edit form loads goes to
-    ' shown, and Close saves the new time.
+    ' Taps the first appointment of the patient in the given row, in the summary's grid and then in the
+    ' list: any edit box an earlier tap left over either, and what the edit form loads, go to shown,
+    ' and Close saves the new time.
     Private Shared Sub EditAppointment(ByVal main As frmMain, ByVal row As Integer, ByVal time As Date, _
             ByVal shown As List(Of Object), ByVal messages As List(Of String))
         OpenPatient(main, row, Sub(summary)
@@ -60,13 +62,17 @@ Public Class AppointmentTests
                                                                                                                   WhenMessage(messages)
                                                                                                                   Choose(frm, "Close")
                                                                                                               End Sub)
-                                                                             Tap(list.dgPatientDoctorSummary)
+                                                                             shown.Add(EditBoxText(list.dgPatientDoctorSummary))
+                                                                             TapCell(list.dgPatientDoctorSummary, 0, 6)
                                                                          End Sub)
-                                   Tap(summary.dgPatientDoctor)
+                                   Tap(summary.pbxDoctor)
+                                   shown.Add(EditBoxText(summary.dgPatientDoctor))
+                                   TapCell(summary.dgPatientDoctor, 0, 0)
                                End Sub)
     End Sub
 
-    ' A tap on the empty list opens nothing; a tap on an appointment edits it.
+    ' A tap on the empty list opens nothing; a tap on an appointment edits it, and the cells tapped
+    ' for one patient show no edit box over the next patient's grids.
     <Fact>
     Public Sub AppointmentIsEditedFromThePatientsList()
         Dim shown As New List(Of Object)
@@ -85,7 +91,7 @@ Public Class AppointmentTests
                 EditAppointment(main, 1, #1/1/2000 10:15:00 AM#, shown, messages)
                 EditAppointment(main, 0, #1/1/2000 4:45:00 PM#, shown, messages)
             End Sub)
-        Assert.Equal({2, 2, #3/6/2027#, "09:00", 1, 1, #3/5/2027#, "14:30"}, shown)
+        Assert.Equal({"", "", 2, 2, #3/6/2027#, "09:00", "", "", 1, 1, #3/5/2027#, "14:30"}, shown)
         Assert.Equal({"1 record updated", "1 record updated"}, messages)
         Dim rows As DataRowCollection = Query("SELECT PatientID, DoctorID, AppointmentTime FROM tblDoctorPatient").Rows
         Assert.Equal({2, 2, #1/1/2000 10:15:00 AM#}, rows(0).ItemArray)

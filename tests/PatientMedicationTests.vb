@@ -15,23 +15,25 @@ Public Class PatientMedicationTests
                                End Sub)
     End Sub
 
-    ' Close with no medicine chosen asks for one and saves nothing; with one it saves it.
+    ' The medicine opens blank. Close with no medicine chosen asks for one and saves nothing; with
+    ' one it saves it.
     <Fact>
     Public Sub MedicationIsAddedForThePatient()
         Dim messages As New List(Of String)
         Run(Sub()
                 Dim main As frmMain = MainWindowWithRecords()
-                CloseWithNothingChosen(Of frmAddPatientMedication)(main, 1, "Add Medication", messages)
+                CloseWithNothingChosen(Of frmAddPatientMedication)(main, 1, "Add Medication", messages, Function(frm) {frm.cmbMedication})
                 AddMedication(main, 1, 3)
             End Sub)
-        Assert.Equal({"Choose a patient and a medicine"}, messages)
+        Assert.Equal({"", "Choose a patient and a medicine"}, messages)
         Dim rows As DataRowCollection = Query("SELECT PatientID, MedicationID, Active, InitialStock, DailyQuantity, StartDate FROM tblPatientMedication").Rows
         Assert.Equal(1, rows.Count)
         Dim row As DataRow = rows(0)
         Assert.Equal({2, 3, True, 28, 2, #4/1/2027#}, row.ItemArray)
     End Sub
 
-    ' A tap on the empty list opens nothing; a tap on a medication edits it.
+    ' A tap on the empty list opens nothing; a tap on a medication edits it, and the tapped cells
+    ' show no edit box when the lists open again.
     <Fact>
     Public Sub MedicationIsEditedFromThePatientsList()
         Dim shown As New List(Of Object)
@@ -55,12 +57,22 @@ Public Class PatientMedicationTests
                                                                                                                                   WhenMessage(messages)
                                                                                                                                   Choose(frm, "Close")
                                                                                                                               End Sub)
-                                                                                       Tap(list.dgPatientMedicationSummary)
+                                                                                       TapCell(list.dgPatientMedicationSummary, 0, 4)
                                                                                    End Sub)
-                                         Tap(summary.dgPatientMedication)
+                                         Tap(summary.pbxMedication)
+                                         TapCell(summary.dgPatientMedication, 0, 0)
+                                     End Sub)
+                OpenPatient(main, 0, Sub(summary)
+                                         WhenShown(Of frmPatientMedicationSummary)(Sub(list)
+                                                                                       shown.Add(EditBoxText(list.dgPatientMedicationSummary))
+                                                                                       Choose(list, "Close")
+                                                                                   End Sub)
+                                         Tap(summary.pbxMedication)
+                                         shown.Add(EditBoxText(summary.dgPatientMedication))
+                                         TapCell(summary.dgPatientMedication, 0, 0)
                                      End Sub)
             End Sub)
-        Assert.Equal({"Statin", CheckState.Checked, #4/1/2027#, "2"}, shown)
+        Assert.Equal({"Statin", CheckState.Checked, #4/1/2027#, "2", "", ""}, shown)
         Assert.Equal({"1 record updated"}, messages)
         Assert.Equal({1L, 3L}, Query("SELECT Active + 0, DailyQuantity + 0 FROM tblPatientMedication").Rows(0).ItemArray)
     End Sub

@@ -31,24 +31,29 @@ Public Class ReOrderTests
         Return Query("SELECT PatientID, MedicationID, DoctorID, SurgeryID, PharmacyID, RefillDate, RefillQty, ReOrderDate IS NULL FROM tblReOrderMedication")
     End Function
 
+    ' The second re-order opens with blank combos after the first, and what is left blank is saved
+    ' as NULL.
     <Fact>
     Public Sub ReOrderKeepsWhatIsChosenAndLeavesTheRestNull()
+        Dim shown As New List(Of String)
         Run(Sub()
                 Dim main As frmMain = MainWindowWithRecords()
                 AddReOrder(main, AddressOf ChooseAll)
                 AddReOrder(main, Sub(frm)
+                                     shown.AddRange({frm.cmbMedication.Text, frm.cmbDoctor.Text, frm.cmbSurgery.Text, frm.cmbPharmacy.Text})
                                      frm.cmbMedication.SelectedValue = 3
                                      frm.txtFillQuantity.Text = ""
                                  End Sub)
             End Sub)
+        Assert.Equal({"", "", "", ""}, shown)
         Dim rows As DataRowCollection = ReOrders().Rows
         Assert.Equal({1, 2, 2, 1, 1, filled, 28, 0L}, rows(0).ItemArray)
         Assert.Equal({1, 3, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, 1L}, rows(1).ItemArray)
     End Sub
 
-    ' Edits the re-order in the given row of Show Reorders, changing only its doctor, and leaves the
-    ' request date picker focused when asked: the list and the form as shown go to shown, then the
-    ' count of rows the list holds after the edit.
+    ' Taps the doctor of the re-order in the given row of Show Reorders and changes only that, leaving
+    ' the request date picker focused when asked: the list, any edit box left over it, and the form as
+    ' shown go to shown, then the count of rows the list holds after the edit.
     Private Shared Sub EditReOrder(ByVal main As frmMain, ByVal row As Integer, ByVal doctorID As Integer, _
             ByVal shown As List(Of Object), ByVal messages As List(Of String), Optional ByVal focusRequest As Boolean = False)
         OpenPatient(main, 0, Sub(summary)
@@ -62,8 +67,8 @@ Public Class ReOrderTests
                                                                                                             WhenMessage(messages)
                                                                                                             Choose(frm, "Close")
                                                                                                         End Sub)
-                                                                     list.dgReOrderSummary.CurrentCell = New DataGridCell(row, 1)
-                                                                     Tap(list.dgReOrderSummary)
+                                                                     shown.Add(EditBoxText(list.dgReOrderSummary))
+                                                                     TapCell(list.dgReOrderSummary, row, 5)
                                                                      shown.Add(table.Rows.Count)
                                                                  End Sub)
                                  Choose(summary, "Patient", "Show Reorders")
@@ -72,7 +77,8 @@ Public Class ReOrderTests
 
     ' A tap on the empty list opens nothing. Then a re-order's doctor is edited, another is added,
     ' and that one is edited: each edit keeps the dates and quantity it does not touch. The request
-    ' date picker, left focused by the first edit, sets no date for the re-order added or edited next.
+    ' date picker, left focused by the first edit, sets no date for the re-order added or edited next,
+    ' and the doctor cell it tapped is left without an edit box.
     <Fact>
     Public Sub ReOrderIsEditedFromTheList()
         Dim shown As New List(Of Object)
@@ -96,7 +102,7 @@ Public Class ReOrderTests
                                  End Sub)
                 EditReOrder(main, 1, 2, shown, messages)
             End Sub)
-        Assert.Equal({"Statin", 2, 2, 1, "28", 1, "Insulin", 3, 1, 1, "", 2}, shown)
+        Assert.Equal({"Statin", "", 2, 2, 1, "28", 1, "Insulin", "", 3, 1, 1, "", 2}, shown)
         Assert.Equal({"1 record updated", "1 record updated"}, messages)
         Dim rows As DataRowCollection = ReOrders().Rows
         Assert.Equal({1, 2, 1, 1, 1, filled, 28, 0L}, rows(0).ItemArray)

@@ -67,6 +67,22 @@ Public Module Ui
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
 
+    ' A stylus tap on a grid's cell, scrolled into view first: the press starts the cell's edit,
+    ' then Click.
+    Public Sub TapCell(ByVal grid As DataGrid, ByVal row As Integer, ByVal column As Integer)
+        grid.CurrentCell = New DataGridCell(row, column)
+        Dim cell As Drawing.Rectangle = grid.GetCellBounds(row, column)
+        Dim press As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 2, cell.Y + 2, 0)
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {press})
+        GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {press})
+        Tap(grid)
+    End Sub
+
+    ' The text of the cell edit boxes showing over the grid, "" where none shows.
+    Public Function EditBoxText(ByVal grid As DataGrid) As String
+        Return String.Join("|", grid.Controls.OfType(Of TextBox)().Where(Function(box) box.Visible).Select(Function(box) box.Text))
+    End Function
+
     ' The main window over two patients, two doctors, two surgeries, a pharmacy and three
     ' medications.
     Public Function MainWindowWithRecords() As frmMain
@@ -97,10 +113,13 @@ Public Module Ui
     End Sub
 
     ' Opens the patient's add form of type T from the summary's Patient menu, presses Close with
-    ' nothing chosen, and cancels once the message is answered.
-    Public Sub CloseWithNothingChosen(Of T As Form)(ByVal main As frmMain, ByVal row As Integer, ByVal menu As String, ByVal messages As List(Of String))
+    ' nothing chosen, and cancels once the message is answered. What the given combos show goes
+    ' to messages before the message does.
+    Public Sub CloseWithNothingChosen(Of T As Form)(ByVal main As frmMain, ByVal row As Integer, ByVal menu As String, ByVal messages As List(Of String), _
+            ByVal combos As Func(Of T, ComboBox()))
         OpenPatient(main, row, Sub(summary)
                                    WhenShown(Of T)(Sub(frm)
+                                                       messages.AddRange(combos(frm).Select(Function(combo) combo.Text))
                                                        WhenMessage(messages)
                                                        Choose(frm, "Close")
                                                        Choose(frm, "Cancel")
