@@ -64,7 +64,12 @@ Public Module Ui
 
     ' A tap on a control whose Click the program handles, as on a grid.
     Public Sub Tap(ByVal target As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+        Raise(target, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ' Calls the control's protected On... method, as its window would on input.
+    Private Sub Raise(ByVal target As Control, ByVal handler As String, ByVal args As EventArgs)
+        GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {args})
     End Sub
 
     ' A stylus tap on a grid's cell, scrolled into view first: the press starts the cell's edit,
@@ -73,8 +78,8 @@ Public Module Ui
         grid.CurrentCell = New DataGridCell(row, column)
         Dim cell As Drawing.Rectangle = grid.GetCellBounds(row, column)
         Dim press As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 2, cell.Y + 2, 0)
-        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {press})
-        GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {press})
+        Raise(grid, "OnMouseDown", press)
+        Raise(grid, "OnMouseUp", press)
         Tap(grid)
     End Sub
 
